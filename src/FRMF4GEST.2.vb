@@ -1,0 +1,155 @@
+Partial Public Class FRMF4GEST
+    Inherits SytaVan.FRM__CHIL
+
+#Region "Declare"
+    Dim fStato As Boolean = False
+    Dim i As Integer = 0
+    Dim lProgr As Long = 0
+    Dim nSez As Integer = 0
+    Dim nSottoSez As Integer = 0
+    Dim nTmp As Integer = 0
+    Dim strIdDeleted As String = ""
+    Dim strNome As String = ""
+    ''' <summary>
+    ''' New String(6) {} gives an upper bound of 6, so the array holds seven empty slots, indexes 0
+    ''' through 6.
+    ''' </summary>
+    Dim strEwhere() As String = New String(6) {}
+    Dim strDescr As String = ""
+    Dim strFile As String = "bsf42007"
+
+    Dim Moduli_P As Integer = 0
+    Dim ModuliExt_P As Integer = 16384
+    Dim ModuliSup_P As Integer = 0
+    Dim ModuliSupExt_P As Integer = 0
+    Dim ModuliPtn_P As Integer = 0
+    Dim ModuliPtnExt_P As Integer = 0
+
+#End Region
+
+#Region "Property"
+    ''' <summary>
+    ''' These properties have no setters, so code outside the class can only read the module values;
+    ''' only the _P fields inside the class can change them.
+    ''' </summary>
+    Public ReadOnly Property Moduli() As Integer
+        Get
+            Return Moduli_P
+        End Get
+    End Property
+    Public ReadOnly Property ModuliExt() As Integer
+        Get
+            Return ModuliExt_P
+        End Get
+    End Property
+    Public ReadOnly Property ModuliSup() As Integer
+        Get
+            Return ModuliSup_P
+        End Get
+    End Property
+    Public ReadOnly Property ModuliSupExt() As Integer
+        Get
+            Return ModuliSupExt_P
+        End Get
+    End Property
+    Public ReadOnly Property ModuliPtn() As Integer
+        Get
+            Return ModuliPtn_P
+        End Get
+    End Property
+    Public ReadOnly Property ModuliPtnExt() As Integer
+        Get
+            Return ModuliPtnExt_P
+        End Get
+    End Property
+
+#End Region
+
+#Region "Option '"
+
+    Dim bAzzeraEdeb As Boolean = True
+    Dim bAzzeraEcred As Boolean = True
+#End Region
+
+    ''' <summary>
+    ''' The debugger steps over members marked this way instead of stopping inside them.
+    ''' </summary>
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Owned components are released only on an explicit Dispose, not during finalization. The
+        ' Nothing check skips this step when no component container exists.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        ' The base class is disposed on both paths, whether or not components existed.
+        MyBase.Dispose(disposing)
+    End Sub
+
+    ''' <summary>
+    ''' WithEvents lets Handles clauses bind to these controls. Assigning a new instance to a field
+    ''' moves its handlers to the new object and detaches them from the old one.
+    ''' </summary>
+    Public WithEvents SolnonexBarManager1 As SytaVan.SOLNONEXBarManager
+
+    Public WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Public WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Public WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Public WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Public WithEvents tlbMain As SytaVan.SOLNONEXBar
+
+    Public WithEvents tlbNuovo As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbApri As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbSalva As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbRipristina As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbCancella As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbZoom As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbElabora As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbCredcompres As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbStampaVideo As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbStampaf24 As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbStrumenti As SytaVan.SOLNONEXBarSubItem
+    Public WithEvents tlbImpostaStampante As SytaVan.SOLNONEXBarMenuItem
+    Public WithEvents tlbGuida As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbEsci As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents pnTop As SytaVan.SOLNONEXGroupBox
+    Public WithEvents fmTopLeft As SytaVan.SOLNONEXGroupBox
+    Public WithEvents lbDestotale As SytaVan.SOLNONEXLabel
+    Public WithEvents lbTotale As SytaVan.SOLNONEXLabel
+    Public WithEvents edDatpag As SytaVan.SOLNONEXTextBoxData
+    Public WithEvents lbDatpag As SytaVan.SOLNONEXLabel
+    Public WithEvents edDatscad As SytaVan.SOLNONEXTextBoxData
+    Public WithEvents lbProgr As SytaVan.SOLNONEXLabel
+    Public WithEvents lbMese As SytaVan.SOLNONEXLabel
+    Public WithEvents lbDatscad As SytaVan.SOLNONEXLabel
+    Public WithEvents lbAnno As SytaVan.SOLNONEXLabel
+    Public WithEvents lbChiave As SytaVan.SOLNONEXLabel
+    Public WithEvents fmDefinitiva As SytaVan.SOLNONEXGroupBox
+    Public WithEvents ckDefinitiva As SytaVan.SOLNONEXCheckBox
+    Public WithEvents fmTopRight As SytaVan.SOLNONEXGroupBox
+    Public WithEvents edFirma As SytaVan.SOLNONEXTextBoxStr
+    Public WithEvents lbFirma As SytaVan.SOLNONEXLabel
+    Public WithEvents edCcbon As SytaVan.SOLNONEXTextBoxStr
+    Public WithEvents edCabbon As SytaVan.SOLNONEXTextBoxNum
+    Public WithEvents lbAbibon As SytaVan.SOLNONEXLabel
+    Public WithEvents edAbibon As SytaVan.SOLNONEXTextBoxNum
+    Public WithEvents edBanc2 As SytaVan.SOLNONEXTextBoxStr
+    Public WithEvents lbCab As SytaVan.SOLNONEXLabel
+    Public WithEvents edCab As SytaVan.SOLNONEXTextBoxNum
+    Public WithEvents edBanc1 As SytaVan.SOLNONEXTextBoxStr
+    Public WithEvents lbAbi As SytaVan.SOLNONEXLabel
+    Public WithEvents edAbi As SytaVan.SOLNONEXTextBoxNum
+    Public WithEvents lbDesconto As SytaVan.SOLNONEXLabel
+    Public WithEvents edConto As SytaVan.SOLNONEXTextBoxNum
+    Public WithEvents lbConto As SytaVan.SOLNONEXLabel
+    Public WithEvents pnBottom As SytaVan.SOLNONEXGroupBox
+    Public WithEvents tsf24 As SytaVan.SOLNONEXTabControl
+    Public WithEvents SolnonexTabPage1 As SytaVan.SOLNONEXTabPage
+    Public WithEvents pnCorpo1 As SytaVan.SOLNONEXGroupBox
+    Public WithEvents HScr1 As SytaVan.NTSHScrollBar
+    Public WithEvents VScr1 As SytaVan.NTSVScrollBar
+    Public WithEvents SolnonexTabPage2 As SytaVan.SOLNONEXTabPage
+End Class
