@@ -93,63 +93,63 @@ Partial Public Class FRMF4GEST
     ''' WithEvents lets Handles clauses bind to these controls. Assigning a new instance to a field
     ''' moves its handlers to the new object and detaches them from the old one.
     ''' </summary>
-    Public WithEvents SolnonexBarManager1 As SytaVan.SOLNONEXBarManager
+    Public WithEvents SolnonexBarManager1 As SytaVan.NTSBarManager
 
     Public WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
     Public WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
     Public WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Public WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
-    Public WithEvents tlbMain As SytaVan.SOLNONEXBar
+    Public WithEvents tlbMain As SytaVan.NTSBar
 
-    Public WithEvents tlbNuovo As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbApri As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbSalva As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbRipristina As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbCancella As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbZoom As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbElabora As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbCredcompres As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbStampaVideo As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbStampaf24 As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbStrumenti As SytaVan.SOLNONEXBarSubItem
-    Public WithEvents tlbImpostaStampante As SytaVan.SOLNONEXBarMenuItem
-    Public WithEvents tlbGuida As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents tlbEsci As SytaVan.SOLNONEXBarButtonItem
-    Public WithEvents pnTop As SytaVan.SOLNONEXGroupBox
-    Public WithEvents fmTopLeft As SytaVan.SOLNONEXGroupBox
-    Public WithEvents lbDestotale As SytaVan.SOLNONEXLabel
-    Public WithEvents lbTotale As SytaVan.SOLNONEXLabel
-    Public WithEvents edDatpag As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents lbDatpag As SytaVan.SOLNONEXLabel
-    Public WithEvents edDatscad As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents lbProgr As SytaVan.SOLNONEXLabel
-    Public WithEvents lbMese As SytaVan.SOLNONEXLabel
-    Public WithEvents lbDatscad As SytaVan.SOLNONEXLabel
-    Public WithEvents lbAnno As SytaVan.SOLNONEXLabel
-    Public WithEvents lbChiave As SytaVan.SOLNONEXLabel
-    Public WithEvents fmDefinitiva As SytaVan.SOLNONEXGroupBox
-    Public WithEvents ckDefinitiva As SytaVan.SOLNONEXCheckBox
-    Public WithEvents fmTopRight As SytaVan.SOLNONEXGroupBox
-    Public WithEvents edFirma As SytaVan.SOLNONEXTextBoxStr
-    Public WithEvents lbFirma As SytaVan.SOLNONEXLabel
-    Public WithEvents edCcbon As SytaVan.SOLNONEXTextBoxStr
-    Public WithEvents edCabbon As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents lbAbibon As SytaVan.SOLNONEXLabel
-    Public WithEvents edAbibon As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edBanc2 As SytaVan.SOLNONEXTextBoxStr
-    Public WithEvents lbCab As SytaVan.SOLNONEXLabel
-    Public WithEvents edCab As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edBanc1 As SytaVan.SOLNONEXTextBoxStr
-    Public WithEvents lbAbi As SytaVan.SOLNONEXLabel
-    Public WithEvents edAbi As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents lbDesconto As SytaVan.SOLNONEXLabel
-    Public WithEvents edConto As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents lbConto As SytaVan.SOLNONEXLabel
-    Public WithEvents pnBottom As SytaVan.SOLNONEXGroupBox
-    Public WithEvents tsf24 As SytaVan.SOLNONEXTabControl
-    Public WithEvents SolnonexTabPage1 As SytaVan.SOLNONEXTabPage
-    Public WithEvents pnCorpo1 As SytaVan.SOLNONEXGroupBox
+    Public WithEvents tlbNuovo As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbApri As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbSalva As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbRipristina As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbCancella As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbZoom As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbElabora As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbCredcompres As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbStampaVideo As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbStampaf24 As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbStrumenti As SytaVan.NTSBarSubItem
+    Public WithEvents tlbImpostaStampante As SytaVan.NTSBarMenuItem
+    Public WithEvents tlbGuida As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbEsci As SytaVan.NTSBarButtonItem
+    Public WithEvents pnTop As SytaVan.NTSGroupBox
+    Public WithEvents fmTopLeft As SytaVan.NTSGroupBox
+    Public WithEvents lbDestotale As SytaVan.NTSLabel
+    Public WithEvents lbTotale As SytaVan.NTSLabel
+    Public WithEvents edDatpag As SytaVan.NTSTextBoxData
+    Public WithEvents lbDatpag As SytaVan.NTSLabel
+    Public WithEvents edDatscad As SytaVan.NTSTextBoxData
+    Public WithEvents lbProgr As SytaVan.NTSLabel
+    Public WithEvents lbMese As SytaVan.NTSLabel
+    Public WithEvents lbDatscad As SytaVan.NTSLabel
+    Public WithEvents lbAnno As SytaVan.NTSLabel
+    Public WithEvents lbChiave As SytaVan.NTSLabel
+    Public WithEvents fmDefinitiva As SytaVan.NTSGroupBox
+    Public WithEvents ckDefinitiva As SytaVan.NTSCheckBox
+    Public WithEvents fmTopRight As SytaVan.NTSGroupBox
+    Public WithEvents edFirma As SytaVan.NTSTextBoxStr
+    Public WithEvents lbFirma As SytaVan.NTSLabel
+    Public WithEvents edCcbon As SytaVan.NTSTextBoxStr
+    Public WithEvents edCabbon As SytaVan.NTSTextBoxNum
+    Public WithEvents lbAbibon As SytaVan.NTSLabel
+    Public WithEvents edAbibon As SytaVan.NTSTextBoxNum
+    Public WithEvents edBanc2 As SytaVan.NTSTextBoxStr
+    Public WithEvents lbCab As SytaVan.NTSLabel
+    Public WithEvents edCab As SytaVan.NTSTextBoxNum
+    Public WithEvents edBanc1 As SytaVan.NTSTextBoxStr
+    Public WithEvents lbAbi As SytaVan.NTSLabel
+    Public WithEvents edAbi As SytaVan.NTSTextBoxNum
+    Public WithEvents lbDesconto As SytaVan.NTSLabel
+    Public WithEvents edConto As SytaVan.NTSTextBoxNum
+    Public WithEvents lbConto As SytaVan.NTSLabel
+    Public WithEvents pnBottom As SytaVan.NTSGroupBox
+    Public WithEvents tsf24 As SytaVan.NTSTabControl
+    Public WithEvents SolnonexTabPage1 As SytaVan.NTSTabPage
+    Public WithEvents pnCorpo1 As SytaVan.NTSGroupBox
     Public WithEvents HScr1 As SytaVan.NTSHScrollBar
     Public WithEvents VScr1 As SytaVan.NTSVScrollBar
-    Public WithEvents SolnonexTabPage2 As SytaVan.SOLNONEXTabPage
+    Public WithEvents SolnonexTabPage2 As SytaVan.NTSTabPage
 End Class

@@ -7,42 +7,6 @@ Imports SytaVan.CLNfrmStd
 Partial Public Class FRMF4GEST
     Inherits SytaVan.FRM__CHIL
 
-    Public oCleGest As CLEF4GEST
-    Public oCallParams As CLE__CLDP
-    Public fStato As Boolean ' se falso la videata è in stato di visulizazione
-    Public strIdDeleted As String
-    Public dRes As System.Windows.Forms.DialogResult
-    Public strFile As String
-
-    Public WithEvents edDatscad As SytaVan.NTSTextBoxData
-    Public WithEvents lbProgr As SytaVan.NTSLabel
-    Public WithEvents lbMese As SytaVan.NTSLabel
-    Public WithEvents lbAnno As SytaVan.NTSLabel
-    Public WithEvents ckDefinitiva As SytaVan.NTSCheckBox
-    Public WithEvents edFirma As SytaVan.NTSTextBoxStr
-    Public WithEvents edCcbon As SytaVan.NTSTextBoxStr
-    Public WithEvents edCabbon As SytaVan.NTSTextBoxNum
-    Public WithEvents edAbibon As SytaVan.NTSTextBoxNum
-    Public WithEvents edConto As SytaVan.NTSTextBoxNum
-    Public WithEvents pnCorpo1 As SytaVan.NTSGroupBox
-    Public WithEvents HScr1 As SytaVan.NTSHScrollBar
-    Public WithEvents VScr1 As SytaVan.NTSVScrollBar
-    Public WithEvents ckErede As SytaVan.NTSCheckBox
-    Public WithEvents ckImpnonsol As SytaVan.NTSCheckBox
-    Public WithEvents pnCorpo2 As SytaVan.NTSGroupBox
-    Public WithEvents HScr2 As SytaVan.NTSHScrollBar
-    Public WithEvents VScr2 As SytaVan.NTSVScrollBar
-    Public WithEvents pnICI As SytaVan.NTSGroupBox
-    Public WithEvents lbNnumpos As SytaVan.NTSLabel
-    Public WithEvents NtsLabel1 As SytaVan.NTSLabel
-    Public WithEvents lbLdetr As SytaVan.NTSLabel
-    Public WithEvents lbSezioneICI As SytaVan.NTSLabel
-    Public WithEvents pnErario As SytaVan.NTSPanel
-    Public WithEvents edEcred As SytaVan.NTSLabel
-    Public WithEvents edTf_codbanc As SytaVan.NTSTextBoxNum
-    Public WithEvents lbIciIdOperatore As SytaVan.NTSLabel
-    Public WithEvents edIciIdOperatore As SytaVan.NTSTextBoxStr
-    Public WithEvents lbDestrib As SytaVan.NTSLabel
 
     Public Overrides Sub GestisciEventiEntity(sender As Object, ByRef e As NTSEventArgs)
 

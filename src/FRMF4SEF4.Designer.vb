@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FRMF4SEF4
     Inherits SytaVan.FRM__CHIL
 
