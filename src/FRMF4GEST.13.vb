@@ -82,7 +82,7 @@ Partial Public Class FRMF4GEST
       edIciIdOperatore.Text = ""
 
       ' One loop covers every section. The 0 to 5 range matches the erario rows, and the If guards
-      ' below limit the smaller sections to four, three and one rows.
+      ' below limit the smaller sections to four, three and two rows.
       For i = 0 To 5
 
         Me.pnErario.Controls("edEtrib" + i.ToString).Text = ""
@@ -118,7 +118,7 @@ Partial Public Class FRMF4GEST
           Me.pnInail.Controls("edNcred" + i.ToString).Text = "0"
         End If
 
-        If i < 1 Then
+        If i < 2 Then
           Me.pnInail.Controls("edPtrib" + i.ToString).Text = ""
           Me.pnInail.Controls("edPannoDA" + i.ToString).Text = "0"
           Me.pnInail.Controls("edPannoA" + i.ToString).Text = "0"

@@ -22,7 +22,7 @@ Public Class FRMF4HLF4
 
     Public dsHlf4 As New DataSet
     Public dcHlf4 As New BindingSource
-    Public bAnnullato As Boolean = False
+    Public bAnnullato As Boolean = True
 
     'parametri memorizzati
     Public nAnno As Integer = 0

@@ -62,6 +62,7 @@ Public Module Ambiente
 
     ''' <summary>A new database with the schema, then the tests' own data.</summary>
     Public Sub DatiBase()
+        NessunaAttesa()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
         If Not bCreato Then
             NpgsqlConnection.ClearAllPools()
@@ -105,6 +106,8 @@ Public Module Ambiente
         Return CType(frm.oApp, AppTest)
     End Function
 
+    Private ReadOnly lstAttese As New List(Of EventHandler)
+
     ''' <summary>When a dialog of type T is open, runs azione on it (once).</summary>
     Public Sub AlDialogo(Of T As Form)(ByVal azione As Action(Of T))
         Dim h As EventHandler = Nothing
@@ -112,8 +115,40 @@ Public Module Ambiente
                 Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                 If frm Is Nothing Then Exit Sub
                 RemoveHandler Application.Idle, h
+                lstAttese.Remove(h)
                 azione(frm)
             End Sub
+        lstAttese.Add(h)
         AddHandler Application.Idle, h
     End Sub
+
+    ''' <summary>True when no dialog awaited by AlDialogo is left; the waits are dropped.</summary>
+    Public Function NessunaAttesa() As Boolean
+        Dim bVuota As Boolean = lstAttese.Count = 0
+        For Each h In lstAttese
+            RemoveHandler Application.Idle, h
+        Next
+        lstAttese.Clear()
+        Return bVuota
+    End Function
+End Module
+
+''' <summary>Typing in the editors as the user does: the text, then leaving the field (validation).</summary>
+Public Module Tastiera
+    Private Sub Chiama(ByVal ctrl As Control, ByVal strMetodo As String, ByVal oArg As Object)
+        ctrl.GetType.GetMethod(strMetodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctrl, New Object() {oArg})
+    End Sub
+
+    Public Sub Digita(ByVal ctrl As Control, ByVal strTesto As String)
+        Dim ed As NTSTextBox = TryCast(ctrl, NTSTextBox)
+        If ed IsNot Nothing Then ed.NTSOldValue = ed.Text
+        ctrl.Text = strTesto
+        Chiama(ctrl, "OnValidating", New ComponentModel.CancelEventArgs)
+        Chiama(ctrl, "OnValidated", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>A private field of the form.</summary>
+    Public Function Campo(ByVal frm As Object, ByVal strNome As String) As Object
+        Return frm.GetType.GetField(strNome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm)
+    End Function
 End Module
