@@ -3,6 +3,7 @@
 Imports Npgsql
 
 Public Class CLD__BASE
+    Implements IDisposable
     Private Shared strConn As String
     Private oConn As NpgsqlConnection
     Private oTrans As NpgsqlTransaction
@@ -65,6 +66,11 @@ Public Class CLD__BASE
     Public Sub ConfermaTransazione()
         oTrans.Commit()
         oTrans = Nothing
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If oConn IsNot Nothing Then oConn.Dispose()
+        oConn = Nothing
     End Sub
 
     Public Sub AnnullaTransazione()

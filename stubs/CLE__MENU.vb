@@ -61,8 +61,10 @@ Public Class CLE__MENU
         Dim strChiave As String = Nothing
         If Not dicChiavi.TryGetValue(strTable, strChiave) Then Return False
         Try
-            Dim oDb As New CLD__BASE
-            Dim dtLetta As DataTable = oDb.LeggiTabella("SELECT * FROM " & strTable.ToLower & " WHERE codditt = @p0 AND " & strChiave & " = @p1", strDitta, NTSCInt(strCode))
+            Dim dtLetta As DataTable
+            Using oDb As New CLD__BASE
+                dtLetta = oDb.LeggiTabella("SELECT * FROM " & strTable.ToLower & " WHERE codditt = @p0 AND " & strChiave & " = @p1", strDitta, NTSCInt(strCode))
+            End Using
             If dt Is Nothing Then dt = New DataTable
             dt.Clear()
             dt.Merge(dtLetta)

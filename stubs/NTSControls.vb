@@ -99,6 +99,7 @@ Public Class NTSTextBox
     Protected oMenuPar As CLE__MENU
     Protected strCaptionPar As String = ""
     Friend nTabella As Integer
+    Private bInScrittura As Boolean
     Public ReadOnly Property Properties As NTSTextEditProperties
     Public Property NTSDbField As String = ""
     Public Property NTSForzaVisZoom As Boolean
@@ -131,7 +132,12 @@ Public Class NTSTextBox
             Return Text
         End Get
         Set(value As String)
-            Text = If(value, "")
+            bInScrittura = True
+            Try
+                Text = If(value, "")
+            Finally
+                bInScrittura = False
+            End Try
             Valida()
         End Set
     End Property
@@ -156,6 +162,12 @@ Public Class NTSTextBox
     Protected Overrides Sub OnEnabledChanged(e As EventArgs)
         BackColor = If(Enabled, SystemColors.Window, SystemColors.Control)
         MyBase.OnEnabledChanged(e)
+    End Sub
+
+    ''' <summary>A text the program sets outside an edit is also the value before the next edit.</summary>
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        If Not Focused And Not bInScrittura Then NTSOldValue = Text
+        MyBase.OnTextChanged(e)
     End Sub
 
     Protected Overrides Sub OnEnter(e As EventArgs)

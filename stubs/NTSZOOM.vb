@@ -6,38 +6,40 @@ Public Class NTSZOOM
 
     ''' <summary>The query of each named zoom: code first, then the columns shown.</summary>
     Friend Shared Function DatiZoom(ByVal strZoom As String, ByVal strDitta As String, ByVal oPar As CLE__PATB) As DataTable
-        Dim oDb As New CLD__BASE
-        Select Case strZoom.ToUpper
-            Case "ZOOMANAGRA"
-                Return oDb.LeggiTabella("SELECT an_conto AS codice, an_descr1 AS descrizione FROM anagra WHERE codditt = @p0 AND an_tipo = @p1 ORDER BY an_conto", strDitta, If(oPar.strTipo = "", "C", oPar.strTipo))
-            Case "ZOOMABICAB"
-                Return oDb.LeggiTabella("SELECT cb_cab AS codice, cb_descr AS descrizione FROM tabcab WHERE cb_abi = @p0 ORDER BY cb_cab", NTSCInt(oPar.strDescr))
-            Case "ZOOMTRIBUTI"
-                Return oDb.LeggiTabella("SELECT tr_codtrib AS codice, tr_descr AS descrizione FROM tabtrib WHERE tr_sezione = @p0 AND tr_sottosez = @p1 ORDER BY tr_codtrib", oPar.nAnno, oPar.nEscomp)
-            Case "ZOOMCOMUNI"
-                Return oDb.LeggiTabella("SELECT co_codice AS codice, co_descr AS descrizione, co_prov AS provincia, co_cap AS cap FROM tabcomu ORDER BY co_descr")
-            Case Else
-                Throw New ArgumentException("Zoom " & strZoom & " sconosciuto.")
-        End Select
+        Using oDb As New CLD__BASE
+            Select Case strZoom.ToUpper
+                Case "ZOOMANAGRA"
+                    Return oDb.LeggiTabella("SELECT an_conto AS codice, an_descr1 AS descrizione FROM anagra WHERE codditt = @p0 AND an_tipo = @p1 ORDER BY an_conto", strDitta, If(oPar.strTipo = "", "C", oPar.strTipo))
+                Case "ZOOMABICAB"
+                    Return oDb.LeggiTabella("SELECT cb_cab AS codice, cb_descr AS descrizione FROM tabcab WHERE cb_abi = @p0 ORDER BY cb_cab", NTSCInt(oPar.strDescr))
+                Case "ZOOMTRIBUTI"
+                    Return oDb.LeggiTabella("SELECT tr_codtrib AS codice, tr_descr AS descrizione FROM tabtrib WHERE tr_sezione = @p0 AND tr_sottosez = @p1 ORDER BY tr_codtrib", oPar.nAnno, oPar.nEscomp)
+                Case "ZOOMCOMUNI"
+                    Return oDb.LeggiTabella("SELECT co_codice AS codice, co_descr AS descrizione, co_prov AS provincia, co_cap AS cap FROM tabcomu ORDER BY co_descr")
+                Case Else
+                    Throw New ArgumentException("Zoom " & strZoom & " sconosciuto.")
+            End Select
+        End Using
     End Function
 
     ''' <summary>The query of the standard zoom of a table id (NTSSetParamTabe).</summary>
     Friend Shared Function DatiTabella(ByVal nTabella As Integer, ByVal strDitta As String) As DataTable
-        Dim oDb As New CLD__BASE
-        Select Case nTabella
-            Case 48
-                Return oDb.LeggiTabella("SELECT ba_abi AS codice, ba_descr AS descrizione FROM tababi ORDER BY ba_abi")
-            Case 49
-                Return oDb.LeggiTabella("SELECT cb_cab AS codice, cb_abi AS abi, cb_descr AS descrizione FROM tabcab ORDER BY cb_abi, cb_cab")
-            Case 3
-                Return oDb.LeggiTabella("SELECT an_conto AS codice, an_descr1 AS descrizione FROM anagra WHERE codditt = @p0 ORDER BY an_conto", strDitta)
-            Case 62
-                Return oDb.LeggiTabella("SELECT tb_codbanc AS codice, tb_descr AS descrizione FROM tabbanc WHERE codditt = @p0 ORDER BY tb_codbanc", strDitta)
-            Case 292
-                Return oDb.LeggiTabella("SELECT tr_codtrib AS codice, tr_descr AS descrizione FROM tabtrib ORDER BY tr_codtrib")
-            Case Else
-                Return Nothing
-        End Select
+        Using oDb As New CLD__BASE
+            Select Case nTabella
+                Case 48
+                    Return oDb.LeggiTabella("SELECT ba_abi AS codice, ba_descr AS descrizione FROM tababi ORDER BY ba_abi")
+                Case 49
+                    Return oDb.LeggiTabella("SELECT cb_cab AS codice, cb_abi AS abi, cb_descr AS descrizione FROM tabcab ORDER BY cb_abi, cb_cab")
+                Case 3
+                    Return oDb.LeggiTabella("SELECT an_conto AS codice, an_descr1 AS descrizione FROM anagra WHERE codditt = @p0 ORDER BY an_conto", strDitta)
+                Case 62
+                    Return oDb.LeggiTabella("SELECT tb_codbanc AS codice, tb_descr AS descrizione FROM tabbanc WHERE codditt = @p0 ORDER BY tb_codbanc", strDitta)
+                Case 292
+                    Return oDb.LeggiTabella("SELECT tr_codtrib AS codice, tr_descr AS descrizione FROM tabtrib ORDER BY tr_codtrib")
+                Case Else
+                    Return Nothing
+            End Select
+        End Using
     End Function
 
     Public Shared Sub ZoomStrIn(ByVal strZoom As String, ByVal strDitta As String, ByVal oPar As CLE__PATB)

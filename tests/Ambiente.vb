@@ -135,16 +135,8 @@ End Module
 
 ''' <summary>Typing in the editors as the user does: the text, then leaving the field (validation).</summary>
 Public Module Tastiera
-    Private Sub Chiama(ByVal ctrl As Control, ByVal strMetodo As String, ByVal oArg As Object)
-        ctrl.GetType.GetMethod(strMetodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctrl, New Object() {oArg})
-    End Sub
-
-    Public Sub Digita(ByVal ctrl As Control, ByVal strTesto As String)
-        Dim ed As NTSTextBox = TryCast(ctrl, NTSTextBox)
-        If ed IsNot Nothing Then ed.NTSOldValue = ed.Text
-        ctrl.Text = strTesto
-        Chiama(ctrl, "OnValidating", New ComponentModel.CancelEventArgs)
-        Chiama(ctrl, "OnValidated", EventArgs.Empty)
+    Public Sub Digita(ByVal ed As NTSTextBox, ByVal strTesto As String)
+        ed.NTSTextDB = strTesto
     End Sub
 
     ''' <summary>A private field of the form.</summary>

@@ -354,6 +354,8 @@ Public Class DelegaTest
             frm.tlbRipristina.PerformClick()
             Apri(frm, 2026, 3, 1)
             Assert.Equal("ANNA VERDI", frm.edFirma.Text)
+            Assert.Equal("1600", frm.edCab.Text)
+            Assert.Equal("FILIALE A", frm.edBanc2.Text)
             Assert.Equal("1001", frm.edEtrib0.Text)
             Assert.Equal("2026", frm.edEanno0.Text)
             Assert.Equal(500D, NTSCDec(frm.edEdeb0.Text))
