@@ -165,14 +165,14 @@ Partial Class FRMF4GEST
             edIannoA3.NTSSetParam(oMenu, oApp.Tr(Me, 128938743273176745, "a mm/aaaa 4 (sezione INPS)"), "0", 6, 0, 122099)
 
             edIdeb0.NTSSetParam(oMenu, oApp.Tr(Me, 128938743724739245, "Importo a debito versato 1 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edIdeb1.NTSSetParam(oMenu, oApp.Tr(Me, 128938743739426745, "Importo a debito versato 1 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edIdeb2.NTSSetParam(oMenu, oApp.Tr(Me, 128938743754426745, "Importo a debito versato 1 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edIdeb3.NTSSetParam(oMenu, oApp.Tr(Me, 128938743798645495, "Importo a debito versato 1 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edIdeb1.NTSSetParam(oMenu, oApp.Tr(Me, 128938743739426745, "Importo a debito versato 2 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edIdeb2.NTSSetParam(oMenu, oApp.Tr(Me, 128938743754426745, "Importo a debito versato 3 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edIdeb3.NTSSetParam(oMenu, oApp.Tr(Me, 128938743798645495, "Importo a debito versato 4 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
 
             edIcred0.NTSSetParam(oMenu, oApp.Tr(Me, 128938744122707995, "Importo a credito compensato 1 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edIcred1.NTSSetParam(oMenu, oApp.Tr(Me, 128938744137239245, "Importo a credito compensato 1 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edIcred2.NTSSetParam(oMenu, oApp.Tr(Me, 128938744152395495, "Importo a credito compensato 1 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edIcred3.NTSSetParam(oMenu, oApp.Tr(Me, 128938744166301745, "Importo a credito compensato 1 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edIcred1.NTSSetParam(oMenu, oApp.Tr(Me, 128938744137239245, "Importo a credito compensato 2 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edIcred2.NTSSetParam(oMenu, oApp.Tr(Me, 128938744152395495, "Importo a credito compensato 3 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edIcred3.NTSSetParam(oMenu, oApp.Tr(Me, 128938744166301745, "Importo a credito compensato 4 (sezione INPS)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
 
             edInote0.NTSSetParam(oMenu, oApp.Tr(Me, 128938744998957995, "Note 1 (sezione INPS)"), 255)
             edInote1.NTSSetParam(oMenu, oApp.Tr(Me, 128938745013801745, "Note 2 (sezione INPS)"), 255)
@@ -202,9 +202,9 @@ Partial Class FRMF4GEST
             edRanno3.NTSSetParam(oMenu, oApp.Tr(Me, 128939286653771820, "Anno di riferimento 4 (sezione REGIONI)"), "0", 4, 0, 2099)
 
             edRdeb0.NTSSetParam(oMenu, oApp.Tr(Me, 128939287117511670, "Importo a debito versato 1 (sezione REGIONI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edRdeb1.NTSSetParam(oMenu, oApp.Tr(Me, 128939287132950135, "Importo a debito versato 1 (sezione REGIONI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edRdeb2.NTSSetParam(oMenu, oApp.Tr(Me, 128939287148144475, "Importo a debito versato 1 (sezione REGIONI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edRdeb3.NTSSetParam(oMenu, oApp.Tr(Me, 128939287164578970, "Importo a debito versato 1 (sezione REGIONI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edRdeb1.NTSSetParam(oMenu, oApp.Tr(Me, 128939287132950135, "Importo a debito versato 2 (sezione REGIONI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edRdeb2.NTSSetParam(oMenu, oApp.Tr(Me, 128939287148144475, "Importo a debito versato 3 (sezione REGIONI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edRdeb3.NTSSetParam(oMenu, oApp.Tr(Me, 128939287164578970, "Importo a debito versato 4 (sezione REGIONI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
 
             edRcred0.NTSSetParam(oMenu, oApp.Tr(Me, 128939287853001705, "Importo a credito compensato 1 (sezione REGIONI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
             edRcred1.NTSSetParam(oMenu, oApp.Tr(Me, 128939287870217400, "Importo a credito compensato 2 (sezione REGIONI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
@@ -317,12 +317,12 @@ Partial Class FRMF4GEST
             edNdeb2.NTSSetParam(oMenu, oApp.Tr(Me, 128939337033442200, "Importo a debito versato 3 (sezione ALTRI ENTI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
 
             edNcred0.NTSSetParam(oMenu, oApp.Tr(Me, 128939337368442200, "Importo a credito compensato 1 (sezione ALTRI ENTI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edNcred1.NTSSetParam(oMenu, oApp.Tr(Me, 128939337384223450, "Importo a credito compensato 1 (sezione ALTRI ENTI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
-            edNcred2.NTSSetParam(oMenu, oApp.Tr(Me, 128939337398598450, "Importo a credito compensato 1 (sezione ALTRI ENTI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edNcred1.NTSSetParam(oMenu, oApp.Tr(Me, 128939337384223450, "Importo a credito compensato 2 (sezione ALTRI ENTI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edNcred2.NTSSetParam(oMenu, oApp.Tr(Me, 128939337398598450, "Importo a credito compensato 3 (sezione ALTRI ENTI)"), oApp.FormatImporti, 13, -9999999999, 99999999999)
 
             edNnote0.NTSSetParam(oMenu, oApp.Tr(Me, 128939337701254700, "Note 1 (sezione ALTRI ENTI)"), 255)
-            edNnote1.NTSSetParam(oMenu, oApp.Tr(Me, 128939337717973450, "Note 1 (sezione ALTRI ENTI)"), 255)
-            edNnote2.NTSSetParam(oMenu, oApp.Tr(Me, 128939337734535950, "Note 1 (sezione ALTRI ENTI)"), 255)
+            edNnote1.NTSSetParam(oMenu, oApp.Tr(Me, 128939337717973450, "Note 2 (sezione ALTRI ENTI)"), 255)
+            edNnote2.NTSSetParam(oMenu, oApp.Tr(Me, 128939337734535950, "Note 3 (sezione ALTRI ENTI)"), 255)
 
             ' Only one ente code is set for the two P rows. Each of those rows has its own sede,
             ' causale, position, period, amounts and notes.
