@@ -363,12 +363,12 @@ Partial Public Class CLEF4GEST
 
         oDb.IniziaTransazione()
         Try
-            If strSostituzione = nAnno.ToString & "/" & nMese.ToString & "/" & nNum.ToString Then
-                ScollegaProgressivi(ElencoProgressivi(strIdDaScollegare))
+            Dim aVecchi() As Integer = {}
+            Dim bSostituisci As Boolean = strSostituzione = nAnno.ToString & "/" & nMese.ToString & "/" & nNum.ToString
+            If bSostituisci Then
+                aVecchi = LeggiRighe(nAnno, nMese, nNum).AsEnumerable.Select(Function(x) NTSCInt(x!mf_progr)).ToArray()
                 CancellaDelega(nAnno, nMese, nNum)
             End If
-            strSostituzione = ""
-            strIdDaScollegare = ""
 
             oDb.Esegui("INSERT INTO testf24 (codditt, tf_anno, tf_mese, tf_num, tf_datscad, tf_datpag, tf_totdoc, tf_abi, tf_cab, tf_banc1, tf_banc2, tf_abibon, tf_cabbon, tf_ccbon, " &
                 "tf_firma, tf_nonsol, tf_erede, tf_prodef, tf_contocli, tf_cferede, tf_iderede, tf_codbanc, tf_idoptrib) VALUES " &
@@ -386,6 +386,15 @@ Partial Public Class CLEF4GEST
                     r.strUfficio, r.strMatr, r.strSede, r.nPeriododa, r.nPeriodoa, r.strEnte, r.strIcirav, r.strIcivar, r.strIciacc, r.strIcisald, r.nIciimm, r.dDetrici,
                     r.strInailcc, r.strInailnum, r.strInailcaus)
             Next
+
+            ' The rows removed on screen (strIdDeleted) and the stored rows that the new version
+            ' no longer holds (imported rows get their progressive here, so the screen shows 0
+            ' for them) free what they had linked.
+            If bSostituisci Then
+                ScollegaProgressivi(ElencoProgressivi(strIdDaScollegare).Union(aVecchi.Except(lstRighe.Select(Function(x) x.nProgr))).ToArray())
+            End If
+            strSostituzione = ""
+            strIdDaScollegare = ""
 
             ' The fragments select the source rows of the E lines imported from the VAT
             ' settlements (tb_lipe...) or from the withholding payments (rtp_...).

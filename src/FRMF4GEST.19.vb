@@ -74,7 +74,7 @@ Partial Public Class FRMF4GEST
                     Next
 
                     If pnErario.Controls("edEtrib" & j.ToString).Text <> "" Then
-                        oApp.MsgBoxInfo(oApp.Tr(Me, 128956891613355405, "Non è stato possibile inserire il tributo |" & dtPag.Rows(i).Item("rtp_7cdtri").ToString & "| in quanto nella sezione erario non c'è più spazio. Creare una nuova delega."))
+                        oApp.MsgBoxInfo(oApp.Tr(Me, 128956891613355405, "Non è stato possibile inserire il tributo |" & strTributo & "| in quanto nella sezione erario non c'è più spazio. Creare una nuova delega."))
                         Return False
                     End If
 

@@ -390,7 +390,7 @@ Partial Public Class FRMF4GEST
         If Not oForm.bAnnullato Then
 
             If oForm.ckIvaMen.Checked Then
-                Call Me.ImportaTributiIva(CLN__STD.NTSCInt(oForm.edAnno.Text), CLN__STD.NTSCInt(oForm.cbPeriodo.SelectedValue), "M")
+                fIva = Me.ImportaTributiIva(CLN__STD.NTSCInt(oForm.edAnno.Text), CLN__STD.NTSCInt(oForm.cbPeriodo.SelectedValue), "M")
             End If
 
             If oForm.ckIvaTrim.Checked Then

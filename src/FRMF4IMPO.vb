@@ -123,7 +123,7 @@ Partial Public Class FRMF4IMPO
         Try
             Select Case cbPeriodo.SelectedValue
                 ' Quarterly VAT is kept only for months that close a quarter (3, 6, 9, 12) and for
-                ' the advance (13). Any other month clears and locks it.
+                ' the advance (13). Any other month clears and locks it, and offers withholdings again.
                 Case "3", "6", "9", "12", "13"
                     GctlSetVisEnab(ckIvaTrim, False)
                     ' Withholdings are cleared and locked only for the advance.
@@ -138,6 +138,7 @@ Partial Public Class FRMF4IMPO
                 Case Else
                     ckIvaTrim.Checked = False
                     ckIvaTrim.Enabled = False
+                    GctlSetVisEnab(ckRitenute, False)
             End Select
 
         Catch ex As Exception

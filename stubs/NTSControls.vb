@@ -356,6 +356,12 @@ Public Class NTSComboBox
         strCaptionPar = strCaption
     End Sub
 
+    ''' <summary>While the list is bound but its ValueMember not yet set there is no value to announce.</summary>
+    Protected Overrides Sub OnSelectedValueChanged(e As EventArgs)
+        If DataSource IsNot Nothing And ValueMember = "" Then Exit Sub
+        MyBase.OnSelectedValueChanged(e)
+    End Sub
+
     Public Shadows Property SelectedValue As Object
         Get
             Return MyBase.SelectedValue
