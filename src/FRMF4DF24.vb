@@ -22,7 +22,7 @@ Public Class FRMF4DF24
     ''' bAnnullato tells the caller whether the user cancelled. bAllowExit is checked by
     ''' FormClosing.
     ''' </summary>
-    Public bAnnullato As Boolean = False
+    Public bAnnullato As Boolean = True
     Public bPersonaGiuridica As Boolean = False
     Public bAllowExit As Boolean = True
 

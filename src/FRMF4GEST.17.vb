@@ -145,7 +145,7 @@ Partial Public Class FRMF4GEST
                             ' the company code never truncated. Example: 2024, 3, 12, PROVA gives
                             ' 2024_03_000000012_PROVA.f24.
                             strNomeFile = frm.edPathfile.Text & IIf(Strings.Right(frm.edPathfile.Text, 1) <> "\", "\", "").ToString & Strings.Right("".PadLeft(4, "0"c) & lbAnno.Text, 4) & "_" & Strings.Right("".PadLeft(2, "0"c) & lbMese.Text, 2) & "_" & Strings.Right("".PadLeft(9, "0"c) & lbProgr.Text, 9) & "_" & DittaCorrente & ".f24"
-                            GeneraF24(strNomeFile, strModalitaSpedizione, frm.edCF.Text, frm.edCognome.Text, frm.edNome.Text, frm.strSesso, frm.edDataNascita.Text, frm.edComuneNascita.Text, frm.edProvinciaNascita.Text, frm.edComuneResidenza.Text, frm.edProvinciaResidenza.Text, frm.edCapResidenza.Text, frm.edIndirizzoResidenza.Text)
+                            GeneraF24(strNomeFile, strModalitaSpedizione, frm.edCF.Text, frm.edCognome.Text, frm.edNome.Text, IIf(frm.optSesso0.Checked, "M", "F").ToString, frm.edDataNascita.Text, frm.edComuneNascita.Text, frm.edProvinciaNascita.Text, frm.edComuneResidenza.Text, frm.edProvinciaResidenza.Text, frm.edCapResidenza.Text, frm.edIndirizzoResidenza.Text)
                     End Select
                     ' The file is shown only if it exists on disk. The generator's Boolean result
                     ' is not used here.

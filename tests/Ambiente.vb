@@ -61,8 +61,15 @@ Public Module Ambiente
     End Function
 
     ''' <summary>A new database with the schema, then the tests' own data.</summary>
+    Private ReadOnly Property FileSettaggi As String
+        Get
+            Return IO.Path.Combine(IO.Path.GetTempPath(), "sytavan_test_settings.txt")
+        End Get
+    End Property
+
     Public Sub DatiBase()
         NessunaAttesa()
+        IO.File.Delete(FileSettaggi)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
         If Not bCreato Then
             NpgsqlConnection.ClearAllPools()
@@ -94,7 +101,7 @@ Public Module Ambiente
     ''' <summary>The F24 screen opened as Sub Main opens it, then shown (Load).</summary>
     Public Function ApriSchermo(Optional ByVal oCallParams As CLE__CLDP = Nothing) As FRMF4GEST
         Dim oApp As New AppTest With {.Ditta = DITTA}
-        Dim oMenu As New CLE__MENU(oApp, IO.Path.Combine(IO.Path.GetTempPath(), "sytavan_test_settings.txt"))
+        Dim oMenu As New CLE__MENU(oApp, FileSettaggi)
         Dim frm As New FRMF4GEST
         Assert.True(frm.Init(oMenu, oCallParams, DITTA))
         frm.Show()
@@ -142,5 +149,34 @@ Public Module Tastiera
     ''' <summary>A private field of the form.</summary>
     Public Function Campo(ByVal frm As Object, ByVal strNome As String) As Object
         Return frm.GetType.GetField(strNome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm)
+    End Function
+End Module
+
+''' <summary>The desktop's opener replaced by a script that notes the file it is asked to open.</summary>
+Public Module Apertura
+    Private strNota As String
+
+    Public Function FileAperto() As String
+        If strNota Is Nothing Then
+            Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath(), "sytavan_test_bin")
+            IO.Directory.CreateDirectory(strDir)
+            strNota = IO.Path.Combine(strDir, "aperto.txt")
+            Dim strScript As String = IO.Path.Combine(strDir, "xdg-open")
+            IO.File.WriteAllText(strScript, "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > '" & strNota & "'" & vbLf)
+            Process.Start("chmod", "+x " & strScript).WaitForExit()
+            Environment.SetEnvironmentVariable("PATH", strDir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        End If
+        IO.File.Delete(strNota)
+        Return strNota
+    End Function
+
+    ''' <summary>The text of a PDF (pdftotext).</summary>
+    Public Function TestoPdf(ByVal strFile As String) As String
+        Dim psi As New ProcessStartInfo("pdftotext", "-layout """ & strFile & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using p As Process = Process.Start(psi)
+            Dim strTesto As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return strTesto
+        End Using
     End Function
 End Module
