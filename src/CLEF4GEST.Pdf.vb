@@ -112,7 +112,7 @@ Partial Public Class CLEF4GEST
                     p.Riga("Codice fiscale del coobbligato, erede, genitore, tutore o curatore fallimentare: " & strCferede & "    Codice identificativo: " & strIderede)
 
                     p.Sezione("SEZIONE ERARIO")
-                    p.Tabella({"Codice tributo", "Rateazione/regione/prov./mese rif.", "Anno di riferimento", "Importi a debito versati", "Importi a credito compensati"}, {90, 150, 95, 100, 100},
+                    p.Tabella({"Codice tributo", "Rateazione/regione/prov./mese rif.", "Anno di riferimento", "Importi a debito", "Importi a credito"}, {90, 150, 95, 100, 100},
                               Righe(6, Function(i) {aEtrib(i), aErate(i), aEanno(i), aEdeb(i), aEcred(i)}), 2)
                     p.Riga("Codice ufficio: " & strEuff & "    Codice atto: " & strEatto)
                     p.Totali(strEtotdeb, strEtotcred, strEsaldo)
@@ -128,7 +128,7 @@ Partial Public Class CLEF4GEST
                     p.Totali(strRtotdeb, strRtotcred, strRsaldo)
 
                     p.Sezione(strSezioneLocali)
-                    p.Tabella({"Codice ente", "Ravv.", "Immob. variati", "Acconto", "Saldo", "Num. immob.", "Codice tributo", "Rateazione", "Anno", "Importi a debito", "Importi a credito"}, {50, 30, 45, 38, 30, 45, 50, 50, 37, 80, 80},
+                    p.Tabella({"Ente", "Ravv.", "Var.", "Acc.", "Saldo", "N. imm.", "Tributo", "Rate", "Anno", "Importi a debito", "Importi a credito"}, {50, 30, 45, 38, 30, 45, 50, 50, 37, 80, 80},
                               Righe(4, Function(i) {aLente(i), Crocetta(bLrav(i)), Crocetta(bLvar(i)), Crocetta(bLacc(i)), Crocetta(bLsaldo(i)), aLimm(i), aLtrib(i), aLrate(i), aLanno(i), aLdeb(i), aLcred(i)}), 2)
                     p.Riga(strDetrazione & ": " & strLdetr & If(strFileModel = "bsf42013", "    Identificativo operazione: " & strIdoptrib, ""))
                     p.Totali(strLtotdeb, strLtotcred, strLsaldo)
