@@ -109,6 +109,19 @@ Public Module Ambiente
         Return frm
     End Function
 
+    ''' <summary>tlbNuovo with the year and month chosen in the dialog; returns the number proposed.</summary>
+    Public Function Nuova(ByVal frm As FRMF4GEST, ByVal nAnno As Integer, ByVal nMese As Integer) As String
+        Dim strProposto As String = Nothing
+        AlDialogo(Of FRMF4SEF4)(Sub(d)
+                                     d.edAnno.Text = nAnno.ToString
+                                     d.cbMese.SelectedValue = nMese.ToString
+                                     strProposto = d.edNum.Text
+                                     d.cmdOK.PerformClick()
+                                 End Sub)
+        frm.tlbNuovo.PerformClick()
+        Return strProposto
+    End Function
+
     Public Function App(ByVal frm As FRM__CHIL) As AppTest
         Return CType(frm.oApp, AppTest)
     End Function

@@ -14,19 +14,6 @@ Public Class DelegaTest
                "UPDATE tabnuma SET nu_numero = 9")
     End Sub
 
-    ''' <summary>tlbNuovo with the year and month chosen in the dialog; returns the number proposed.</summary>
-    Private Shared Function Nuova(ByVal frm As FRMF4GEST, ByVal nAnno As Integer, ByVal nMese As Integer) As String
-        Dim strProposto As String = Nothing
-        AlDialogo(Of FRMF4SEF4)(Sub(d)
-                                     d.edAnno.Text = nAnno.ToString
-                                     d.cbMese.SelectedValue = nMese.ToString
-                                     strProposto = d.edNum.Text
-                                     d.cmdOK.PerformClick()
-                                 End Sub)
-        frm.tlbNuovo.PerformClick()
-        Return strProposto
-    End Function
-
     Private Shared Sub Apri(ByVal frm As FRMF4GEST, ByVal nAnno As Integer, ByVal nMese As Integer, ByVal nNum As Integer)
         AlDialogo(Of FRMF4SEF4)(Sub(d)
                                      d.edAnno.Text = nAnno.ToString

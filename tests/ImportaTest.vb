@@ -3,12 +3,7 @@ Public Class ImportaTest
 
     Private Shared Function NuovaDicembre() As FRMF4GEST
         Dim frm = ApriSchermo()
-        AlDialogo(Of FRMF4SEF4)(Sub(d)
-                                     d.edAnno.Text = "2026"
-                                     d.cbMese.SelectedValue = "12"
-                                     d.cmdOK.PerformClick()
-                                 End Sub)
-        frm.tlbNuovo.PerformClick()
+        Nuova(frm, 2026, 12)
         Return frm
     End Function
 

@@ -5,12 +5,7 @@ Public Class StampaTest
     Private Shared Function DelegaCompilata() As FRMF4GEST
         Dim frm = ApriSchermo()
         App(frm).AscDir = IO.Path.GetTempPath()
-        AlDialogo(Of FRMF4SEF4)(Sub(d)
-                                     d.edAnno.Text = "2026"
-                                     d.cbMese.SelectedValue = "12"
-                                     d.cmdOK.PerformClick()
-                                 End Sub)
-        frm.tlbNuovo.PerformClick()
+        Nuova(frm, 2026, 12)
         Digita(frm.edFirma, "LUCA BIANCHI")
         Digita(frm.edEtrib0, "6011")
         Digita(frm.edEanno0, "2026")

@@ -16,8 +16,7 @@ Public Class ZoomTest
 
     Private Shared Function NuovaDelega() As FRMF4GEST
         Dim frm = ApriSchermo()
-        AlDialogo(Of FRMF4SEF4)(Sub(d) d.cmdOK.PerformClick())
-        frm.tlbNuovo.PerformClick()
+        Nuova(frm, 2026, 12)
         Return frm
     End Function
 
