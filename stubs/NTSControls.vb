@@ -234,8 +234,9 @@ Public Class NTSTextBoxNum
         NTSFormat = strFormat
         dMinPar = dMin
         dMaxPar = dMax
-        ' The length counts the digits; sign, separators and decimals get their own room.
-        MaxLength = If(nMaxLen <= 0, 32767, nMaxLen + If(strFormat = "0", 1, 8))
+        ' The length counts the digits; a sign, the thousands separators and the decimals get
+        ' their own room.
+        MaxLength = If(nMaxLen <= 0, 32767, nMaxLen + If(dMin < 0, 1, 0) + If(strFormat = "0", 0, nMaxLen \ 3 + 3))
     End Sub
 
     Public Sub NTSSetParamTabe(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal nTable As Integer)
