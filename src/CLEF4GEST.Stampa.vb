@@ -7,10 +7,10 @@ Partial Public Class CLEF4GEST
 #Region "Dati ditta e comuni"
     ''' <summary>Legal person flag and SIA code of the company.</summary>
     Public Sub LeggiDatiDitta(ByRef bPersonaGiuridica As Boolean, ByRef strSia As String)
-        Dim dt As DataTable = oDb.LeggiTabella("SELECT az_persgiur, az_sia FROM tabanaz WHERE codditt = @p0", strDittaCorrente)
-        If dt.Rows.Count = 0 Then Exit Sub
-        bPersonaGiuridica = NTSCStr(dt.Rows(0)!az_persgiur) = "S"
-        strSia = NTSCStr(dt.Rows(0)!az_sia)
+        Dim dr As DataRow = LeggiDitta()
+        If dr Is Nothing Then Exit Sub
+        bPersonaGiuridica = NTSCStr(dr!az_persgiur) = "S"
+        strSia = NTSCStr(dr!az_sia)
     End Sub
 
     Public Function RitornaDatiComune(ByVal strCodice As String, ByRef strComune As String, ByRef strProvincia As String, ByRef strCAP As String) As Boolean
@@ -25,7 +25,7 @@ Partial Public Class CLEF4GEST
 
 
 #Region "Controlli e campi dei file"
-    ''' <summary>The company master, as the outputs use it.</summary>
+    ''' <summary>The company master.</summary>
     Private Function LeggiDitta() As DataRow
         Dim dt As DataTable = oDb.LeggiTabella("SELECT * FROM tabanaz WHERE codditt = @p0", strDittaCorrente)
         If dt.Rows.Count = 0 Then Return Nothing

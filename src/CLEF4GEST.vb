@@ -13,7 +13,10 @@ Partial Public Class CLEF4GEST
 
     ' Replace of a stored slip started by FileCancella(True) and carried out by FileAggiorna.
     Private strSostituzione As String = ""
-    Private strIdDaScollegare As String = ""
+
+    ' The name of the slip's account: the company itself for account 0.
+    Private Const SQL_CONTO As String = "CASE WHEN tf.tf_contocli = 0 THEN az.az_ragsoc ELSE COALESCE(an.an_descr1, '') END AS an_descr1"
+    Private Const SQL_DA_TESTF24 As String = "FROM testf24 tf LEFT JOIN tabanaz az ON az.codditt = tf.codditt LEFT JOIN anagra an ON an.codditt = tf.codditt AND an.an_conto = tf.tf_contocli "
 
     Public bNew As Boolean = False
     Public bModuloCG As Boolean = False
@@ -49,7 +52,8 @@ Partial Public Class CLEF4GEST
 
     ''' <summary>Reads the company master: strCaption is the company name.</summary>
     Public Sub IntestazioneDitta()
-        strCaption = NTSCStr(oDb.Valore("SELECT az_ragsoc FROM tabanaz WHERE codditt = @p0", strDittaCorrente))
+        Dim dr As DataRow = LeggiDitta()
+        If dr IsNot Nothing Then strCaption = NTSCStr(dr!az_ragsoc)
     End Sub
 
     ''' <summary>Loads the company's proposing bank (ABI/CAB) and its debit bank (TABBANC).</summary>
@@ -122,8 +126,7 @@ Partial Public Class CLEF4GEST
 #Region "Lettura"
     ''' <summary>The slips of the month for the look-up list (table TESTF24).</summary>
     Public Sub ApriZoom(ByVal nAnno As Integer, ByVal nMese As Integer, ByRef ds As DataSet)
-        Dim dt As DataTable = oDb.LeggiTabella("SELECT tf.tf_num, CASE WHEN tf.tf_contocli = 0 THEN az.az_ragsoc ELSE COALESCE(an.an_descr1, '') END AS an_descr1, tf.tf_totdoc " &
-            "FROM testf24 tf LEFT JOIN tabanaz az ON az.codditt = tf.codditt LEFT JOIN anagra an ON an.codditt = tf.codditt AND an.an_conto = tf.tf_contocli " &
+        Dim dt As DataTable = oDb.LeggiTabella("SELECT tf.tf_num, " & SQL_CONTO & ", tf.tf_totdoc " & SQL_DA_TESTF24 &
             "WHERE tf.codditt = @p0 AND tf.tf_anno = @p1 AND tf.tf_mese = @p2 ORDER BY tf.tf_num", strDittaCorrente, nAnno, nMese)
         dt.TableName = "TESTF24"
         If ds Is Nothing Then ds = New DataSet
@@ -135,9 +138,7 @@ Partial Public Class CLEF4GEST
     Public Sub FileApri(ByVal nAnno As Integer, ByVal nMese As Integer, ByVal nNum As Integer, ByRef dt As DataTable, ByRef dt1 As DataTable)
         dt = oDb.LeggiTabella("SELECT to_char(tf.tf_datscad, 'DD/MM/YYYY') AS tf_datscad, COALESCE(to_char(tf.tf_datpag, 'DD/MM/YYYY'), '') AS tf_datpag, " &
             "tf.tf_abi, tf.tf_cab, tf.tf_banc1, tf.tf_banc2, tf.tf_abibon, tf.tf_cabbon, tf.tf_ccbon, tf.tf_firma, tf.tf_codbanc, tf.tf_contocli, " &
-            "CASE WHEN tf.tf_contocli = 0 THEN az.az_ragsoc ELSE COALESCE(an.an_descr1, '') END AS an_descr1, tf.tf_cferede, tf.tf_iderede, " &
-            "tf.tf_prodef, tf.tf_erede, tf.tf_nonsol, tf.tf_idoptrib, tf.tf_totdoc " &
-            "FROM testf24 tf LEFT JOIN tabanaz az ON az.codditt = tf.codditt LEFT JOIN anagra an ON an.codditt = tf.codditt AND an.an_conto = tf.tf_contocli " &
+            SQL_CONTO & ", tf.tf_cferede, tf.tf_iderede, tf.tf_prodef, tf.tf_erede, tf.tf_nonsol, tf.tf_idoptrib, tf.tf_totdoc " & SQL_DA_TESTF24 &
             "WHERE tf.codditt = @p0 AND tf.tf_anno = @p1 AND tf.tf_mese = @p2 AND tf.tf_num = @p3", strDittaCorrente, nAnno, nMese, nNum)
         dt1 = LeggiRighe(nAnno, nMese, nNum)
     End Sub
@@ -145,6 +146,10 @@ Partial Public Class CLEF4GEST
     Protected Function LeggiRighe(ByVal nAnno As Integer, ByVal nMese As Integer, ByVal nNum As Integer) As DataTable
         Return oDb.LeggiTabella("SELECT * FROM movf24 WHERE codditt = @p0 AND mf_anno = @p1 AND mf_mese = @p2 AND mf_num = @p3 " &
             "ORDER BY position(mf_sezione in 'EIRLNP'), mf_riga", strDittaCorrente, nAnno, nMese, nNum)
+    End Function
+
+    Private Function ProgressiviDelega(ByVal nAnno As Integer, ByVal nMese As Integer, ByVal nNum As Integer) As Integer()
+        Return LeggiRighe(nAnno, nMese, nNum).AsEnumerable.Select(Function(r) NTSCInt(r!mf_progr)).ToArray()
     End Function
 #End Region
 
@@ -156,28 +161,24 @@ Partial Public Class CLEF4GEST
         Return False
     End Function
 
+    ''' <summary>The description the query reads into strDescr; when there is none, the error message.</summary>
+    Private Function LeggiDescrizione(ByRef strDescr As String, ByVal strErrore As String, ByVal strSql As String, ParamArray aPar() As Object) As Boolean
+        Dim o As Object = oDb.Valore(strSql, aPar)
+        strDescr = NTSCStr(o)
+        If o Is Nothing Then Errore(strErrore)
+        Return o IsNot Nothing
+    End Function
+
     Public Function edAbi_Validated(ByVal nAbi As Integer, ByRef strDescr As String) As Boolean
         strDescr = ""
         If nAbi = 0 Then Return True
-        Dim o As Object = oDb.Valore("SELECT ba_descr FROM tababi WHERE ba_abi = @p0", nAbi)
-        If o Is Nothing Then
-            Errore("Codice ABI " & nAbi.ToString & " inesistente.")
-            Return False
-        End If
-        strDescr = NTSCStr(o)
-        Return True
+        Return LeggiDescrizione(strDescr, "Codice ABI " & nAbi.ToString & " inesistente.", "SELECT ba_descr FROM tababi WHERE ba_abi = @p0", nAbi)
     End Function
 
     Public Function edCab_Validated(ByVal nAbi As Integer, ByVal nCab As Integer, ByRef strDescr As String) As Boolean
         strDescr = ""
         If nCab = 0 Then Return True
-        Dim o As Object = oDb.Valore("SELECT cb_descr FROM tabcab WHERE cb_abi = @p0 AND cb_cab = @p1", nAbi, nCab)
-        If o Is Nothing Then
-            Errore("Codice CAB " & nCab.ToString & " inesistente per l'ABI " & nAbi.ToString & ".")
-            Return False
-        End If
-        strDescr = NTSCStr(o)
-        Return True
+        Return LeggiDescrizione(strDescr, "Codice CAB " & nCab.ToString & " inesistente per l'ABI " & nAbi.ToString & ".", "SELECT cb_descr FROM tabcab WHERE cb_abi = @p0 AND cb_cab = @p1", nAbi, nCab)
     End Function
 
     ''' <summary>A client account with its name, its bank and the bank names.</summary>
@@ -213,26 +214,25 @@ Partial Public Class CLEF4GEST
         oDb.Esegui("UPDATE ritpag SET rtp_f24progr = 0 WHERE codditt = @p0 AND rtp_f24progr = ANY(@p1)", strDittaCorrente, aProgr)
     End Sub
 
+    ''' <summary>Deletes the header; its rows go with it (ON DELETE CASCADE).</summary>
     Private Sub CancellaDelega(ByVal nAnno As Integer, ByVal nMese As Integer, ByVal nNum As Integer)
-        oDb.Esegui("DELETE FROM movf24 WHERE codditt = @p0 AND mf_anno = @p1 AND mf_mese = @p2 AND mf_num = @p3", strDittaCorrente, nAnno, nMese, nNum)
         oDb.Esegui("DELETE FROM testf24 WHERE codditt = @p0 AND tf_anno = @p1 AND tf_mese = @p2 AND tf_num = @p3", strDittaCorrente, nAnno, nMese, nNum)
     End Sub
 
     ''' <summary>
     ''' bPerSalva False deletes the slip and unlinks all it had linked. bPerSalva True prepares the
-    ''' replace of the stored slip: FileAggiorna deletes it and unlinks the removed rows
-    ''' (strIdDeleted) in the transaction that stores the new version.
+    ''' replace of the stored slip: FileAggiorna deletes it and unlinks the stored rows the new
+    ''' version no longer holds, those of strIdDeleted among them, in the transaction that stores
+    ''' the new version.
     ''' </summary>
     Public Sub FileCancella(ByVal bPerSalva As Boolean, ByVal strIdDeleted As String, ByVal nAnno As Integer, ByVal nMese As Integer, ByVal nNum As Integer)
         If bPerSalva Then
             strSostituzione = nAnno.ToString & "/" & nMese.ToString & "/" & nNum.ToString
-            strIdDaScollegare = NTSCStr(strIdDeleted)
             Exit Sub
         End If
         oDb.IniziaTransazione()
         Try
-            Dim aProgr() As Integer = LeggiRighe(nAnno, nMese, nNum).AsEnumerable.Select(Function(r) NTSCInt(r!mf_progr)).ToArray()
-            ScollegaProgressivi(aProgr)
+            ScollegaProgressivi(ProgressiviDelega(nAnno, nMese, nNum))
             CancellaDelega(nAnno, nMese, nNum)
             oDb.ConfermaTransazione()
         Catch
@@ -364,9 +364,8 @@ Partial Public Class CLEF4GEST
         oDb.IniziaTransazione()
         Try
             Dim aVecchi() As Integer = {}
-            Dim bSostituisci As Boolean = strSostituzione = nAnno.ToString & "/" & nMese.ToString & "/" & nNum.ToString
-            If bSostituisci Then
-                aVecchi = LeggiRighe(nAnno, nMese, nNum).AsEnumerable.Select(Function(x) NTSCInt(x!mf_progr)).ToArray()
+            If strSostituzione = nAnno.ToString & "/" & nMese.ToString & "/" & nNum.ToString Then
+                aVecchi = ProgressiviDelega(nAnno, nMese, nNum)
                 CancellaDelega(nAnno, nMese, nNum)
             End If
 
@@ -387,14 +386,11 @@ Partial Public Class CLEF4GEST
                     r.strInailcc, r.strInailnum, r.strInailcaus)
             Next
 
-            ' The rows removed on screen (strIdDeleted) and the stored rows that the new version
-            ' no longer holds (imported rows get their progressive here, so the screen shows 0
-            ' for them) free what they had linked.
-            If bSostituisci Then
-                ScollegaProgressivi(ElencoProgressivi(strIdDaScollegare).Union(aVecchi.Except(lstRighe.Select(Function(x) x.nProgr))).ToArray())
-            End If
+            ' The stored rows that the new version no longer holds free what they had linked:
+            ' the rows removed on screen (strIdDeleted), and the imported rows, which get their
+            ' progressive here, so the screen shows 0 for them.
+            ScollegaProgressivi(aVecchi.Except(lstRighe.Select(Function(x) x.nProgr)).ToArray())
             strSostituzione = ""
-            strIdDaScollegare = ""
 
             ' The fragments select the source rows of the E lines imported from the VAT
             ' settlements (tb_lipe...) or from the withholding payments (rtp_...).

@@ -99,19 +99,26 @@ Public Module CLN__STD
     Public Function NTSIstanziaDll(ByVal strServerDir As String, ByVal strNetDir As String, ByVal strBn As String, ByVal strBe As String, ByRef oOut As Object, ByRef strErr As String, Optional ByVal o7 As Object = Nothing, Optional ByVal s8 As String = "", Optional ByVal s9 As String = "") As Boolean
         Dim strClasse As String = "SytaVan.CLE" & strBe.Substring(2)
         Try
-            For Each asm As Reflection.Assembly In AppDomain.CurrentDomain.GetAssemblies()
-                Dim t As Type = asm.GetType(strClasse, False, True)
-                If t IsNot Nothing Then
-                    oOut = Activator.CreateInstance(t)
-                    Return True
-                End If
-            Next
+            Dim t As Type = TrovaTipo(strClasse)
+            If t IsNot Nothing Then
+                oOut = Activator.CreateInstance(t)
+                Return True
+            End If
             strErr = "Classe " & strClasse & " non trovata."
             Return False
         Catch ex As Exception
             strErr = ex.Message
             Return False
         End Try
+    End Function
+
+    ''' <summary>The type of that full name in the loaded assemblies, or Nothing.</summary>
+    Friend Function TrovaTipo(ByVal strNome As String) As Type
+        For Each asm As Reflection.Assembly In AppDomain.CurrentDomain.GetAssemblies()
+            Dim t As Type = asm.GetType(strNome, False, True)
+            If t IsNot Nothing Then Return t
+        Next
+        Return Nothing
     End Function
 
     Public Sub AddDirSep(ByRef strPath As String)

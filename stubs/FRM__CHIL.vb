@@ -127,15 +127,9 @@ Public Class FRM__CHIL
         Return Nothing
     End Function
 
-    ''' <summary>A new instance of the form class of that name, from the form's own assembly.</summary>
+    ''' <summary>A new instance of the form class of that name.</summary>
     Public Function NTSNewFormModal(ByVal strFormName As String) As Form
-        Dim t As Type = Me.GetType.Assembly.GetType("SytaVan." & strFormName, False, True)
-        If t Is Nothing Then
-            For Each asm As Reflection.Assembly In AppDomain.CurrentDomain.GetAssemblies()
-                t = asm.GetType("SytaVan." & strFormName, False, True)
-                If t IsNot Nothing Then Exit For
-            Next
-        End If
+        Dim t As Type = TrovaTipo("SytaVan." & strFormName)
         If t Is Nothing Then Throw New ArgumentException("Form " & strFormName & " non trovata.")
         Return CType(Activator.CreateInstance(t), Form)
     End Function

@@ -43,20 +43,14 @@ Public Module Ambiente
     End Property
 
     Public Sub Esegui(ByVal strSql As String)
-        Using cn As New NpgsqlConnection(CLD__BASE.StringaConnessione)
-            cn.Open()
-            Using cmd As New NpgsqlCommand(strSql, cn)
-                cmd.ExecuteNonQuery()
-            End Using
+        Using oDb As New CLD__BASE
+            oDb.Esegui(strSql)
         End Using
     End Sub
 
     Public Function Valore(ByVal strSql As String) As Object
-        Using cn As New NpgsqlConnection(CLD__BASE.StringaConnessione)
-            cn.Open()
-            Using cmd As New NpgsqlCommand(strSql, cn)
-                Return cmd.ExecuteScalar()
-            End Using
+        Using oDb As New CLD__BASE
+            Return oDb.Valore(strSql)
         End Using
     End Function
 
