@@ -32,9 +32,12 @@ Public Class CLE__APP
         ErrorLogFile = IO.Path.Combine(IO.Path.GetTempPath(), "SytaVan_errori.log")
     End Sub
 
-    ''' <summary>The texts are not translated: the Italian text is returned as it is.</summary>
+    ''' <summary>
+    ''' The texts are not translated: the Italian text is returned without the "|" that mark its
+    ''' variable parts for the translation.
+    ''' </summary>
     Public Overridable Function Tr(ByVal oForm As Object, ByVal lId As Long, ByVal strText As String) As String
-        Return strText
+        Return strText.Replace("|", "")
     End Function
 
     Public Overridable Sub MsgBoxErr(ByVal strMsg As String)

@@ -20,21 +20,16 @@ End Class
 Public Class CLE__BASN
     ' The event tags the base form handles, each 10 characters long.
     Public Const EVENTO_ERRORE As String = "MSG_ERROR:"
-    Public Const EVENTO_INFO As String = "MSG_INFO_:"
     Public Const EVENTO_FILE As String = "SHOW_FILE:"
 
     Friend Shared oGestoreEvento As Object
     Friend Shared bInEvento As Boolean
     Protected oApp As CLE__APP
-    Protected oScript As Object
-    Protected oCleComm As Object
 
     Public Event RemoteEvent(ByVal sender As Object, ByRef e As NTSEventArgs)
 
     Public Overridable Function Init(ByVal App As CLE__APP, ByVal Script As Object, ByVal CleComm As Object, Optional ByVal strParam As String = "", Optional ByVal bRemoting As Boolean = False, Optional ByRef strRemoteServer As String = "", Optional ByRef strRemotePort As String = "") As Boolean
         oApp = App
-        oScript = Script
-        oCleComm = CleComm
         Return True
     End Function
 
@@ -70,6 +65,7 @@ Public Class CLE__PATB
     Public strDescr As String = ""
     Public nAnno As Integer
     Public nEscomp As Integer
+    Friend strProposto As String = ""
 End Class
 
 Public Class OBJ__APP

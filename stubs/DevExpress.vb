@@ -144,12 +144,7 @@ Namespace Global.DevExpress.XtraEditors.Controls
     End Enum
 
     Public Class EditorButton
-        Public ReadOnly Property Kind As ButtonPredefines
-        Public Sub New()
-            Me.New(ButtonPredefines.Ellipsis)
-        End Sub
-        Public Sub New(ByVal kind As ButtonPredefines)
-            Me.Kind = kind
+        Public Sub New(Optional ByVal kind As ButtonPredefines = ButtonPredefines.Ellipsis)
         End Sub
     End Class
 

@@ -68,6 +68,11 @@ Public Class FRM__CHIL
         End If
     End Sub
 
+    ''' <summary>A key sent by the program (SendKeys) takes the path of a pressed key.</summary>
+    Friend Sub TastoInviato(ByVal tasto As Keys)
+        OnKeyDown(New KeyEventArgs(tasto))
+    End Sub
+
     ''' <summary>The help of the form: its topic is the form's name.</summary>
     Private Sub MostraGuida()
         Dim strMsg As String = "Guida in linea" & vbCrLf & "Argomento: " & Name & " - " & Text
@@ -91,7 +96,6 @@ Public Class FRM__CHIL
         If Not IsMyThrowRemoteEvent() OrElse oApp Is Nothing Then Exit Sub
         For Each strEvento As String In NTSCStr(e.TipoEvento).Split("|"c)
             If strEvento.StartsWith(CLE__BASN.EVENTO_ERRORE) Then oApp.MsgBoxErr(e.Message)
-            If strEvento.StartsWith(CLE__BASN.EVENTO_INFO) Then oApp.MsgBoxInfo(e.Message)
         Next
     End Sub
 
@@ -164,9 +168,10 @@ Public Class FRM__CHIL
         End If
     End Sub
 
-    ''' <summary>Proposes the field's text to the look-up that follows.</summary>
+    ''' <summary>Proposes the field's text to the look-up that follows; a cancel hands it back.</summary>
     Public Sub SetFastZoom(ByVal strValue As String, ByVal oPar As CLE__PATB)
         NTSZOOM.strIn = If(strValue, "")
+        oPar.strProposto = If(strValue, "")
     End Sub
 
     ''' <summary>Runs the validation of the focused editor, as leaving it does.</summary>

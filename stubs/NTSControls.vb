@@ -110,13 +110,6 @@ Public Class NTSTextBox
         BackColor = SystemColors.Window
     End Sub
 
-    ''' <summary>The caption given by NTSSetParam, used in messages.</summary>
-    Public ReadOnly Property NTSCaption As String
-        Get
-            Return strCaptionPar
-        End Get
-    End Property
-
     Public Property EditValue As Object
         Get
             Return Text
@@ -300,7 +293,6 @@ End Class
 
 Public Class NTSCheckBox
     Inherits CheckBox
-    Protected strCaptionPar As String = ""
     Public ReadOnly Property Properties As NTSCheckEditProperties
     Public Property NTSCheckValue As String = "S"
     Public Property NTSUnCheckValue As String = "N"
@@ -310,7 +302,6 @@ Public Class NTSCheckBox
     End Sub
 
     Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal strCheckValue As String, ByVal strUnCheckValue As String)
-        strCaptionPar = strCaption
         NTSCheckValue = strCheckValue
         NTSUnCheckValue = strUnCheckValue
     End Sub
@@ -318,7 +309,6 @@ End Class
 
 Public Class NTSRadioButton
     Inherits RadioButton
-    Protected strCaptionPar As String = ""
     Public ReadOnly Property Properties As NTSCheckEditProperties
     Public Property NTSCheckValue As String = "S"
 
@@ -336,7 +326,6 @@ Public Class NTSRadioButton
     End Property
 
     Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal strCheckValue As String)
-        strCaptionPar = strCaption
         NTSCheckValue = strCheckValue
     End Sub
 End Class
@@ -344,7 +333,6 @@ End Class
 ''' <summary>List-only combo box; SelectedValue matches the value whatever its type.</summary>
 Public Class NTSComboBox
     Inherits ComboBox
-    Protected strCaptionPar As String = ""
     Public ReadOnly Property Properties As NTSComboProperties
     Public Property NTSDbField As String = ""
 
@@ -354,7 +342,6 @@ Public Class NTSComboBox
     End Sub
 
     Public Sub NTSSetParam(ByVal strCaption As String)
-        strCaptionPar = strCaption
     End Sub
 
     ''' <summary>While the list is bound but its ValueMember not yet set there is no value to announce.</summary>

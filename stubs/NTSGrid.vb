@@ -21,17 +21,14 @@ Public Class NTSGridColumn
     Public Property Visible As Boolean = True
     Public Property VisibleIndex As Integer
     Friend strFormato As String = ""
-    Friend nLunghezza As Integer
 
     Public Sub NTSSetParamNUM(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal strFormat As String, ByVal nMaxLen As Integer)
         Caption = strCaption
         strFormato = strFormat
-        nLunghezza = nMaxLen
     End Sub
 
     Public Sub NTSSetParamSTR(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal nMaxLen As Integer)
         Caption = strCaption
-        nLunghezza = nMaxLen
     End Sub
 
     Public Class OpzioniColonna

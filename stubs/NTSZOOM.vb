@@ -1,5 +1,6 @@
 ' Stand-in (outside code): the framework's look-ups. Each zoom is a pick list over its database
-' table; the chosen code is left in strIn, which a cancel leaves unchanged.
+' table; the chosen code is left in strIn, and a cancel leaves there the value proposed through
+' SetFastZoom, empty when none was proposed.
 
 Public Class NTSZOOM
     Public Shared strIn As String = ""
@@ -43,9 +44,7 @@ Public Class NTSZOOM
     End Function
 
     Public Shared Sub ZoomStrIn(ByVal strZoom As String, ByVal strDitta As String, ByVal oPar As CLE__PATB)
-        Dim strScelto As String = Scegli(DatiZoom(strZoom, strDitta, oPar), strZoom, NTSCStr(strIn), Nothing)
-        If strScelto IsNot Nothing Then strIn = strScelto
-        If strIn Is Nothing Then strIn = ""
+        strIn = If(Scegli(DatiZoom(strZoom, strDitta, oPar), strZoom, NTSCStr(strIn), Nothing), oPar.strProposto)
     End Sub
 
     Friend Shared Function ZoomTabella(ByVal nTabella As Integer, ByVal strDitta As String, ByVal strAttuale As String, ByVal owner As IWin32Window) As String

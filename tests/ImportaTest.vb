@@ -92,7 +92,7 @@ Public Class ImportaTest
             Assert.Equal(3, App(frm).Info.Count)
             Assert.Contains("nessuna liquidazione IVA", App(frm).Info(0))
             Assert.Contains("importo a credito o a zero", App(frm).Info(1))
-            Assert.Contains("|2026|/|11|/|4|", App(frm).Info(2))
+            Assert.Contains("2026/11/4", App(frm).Info(2))
             Assert.Equal("", frm.edEtrib0.Text)
         End Using
     End Sub
@@ -138,7 +138,7 @@ Public Class ImportaTest
                 frm.pnErario.Controls("edEtrib" & i.ToString).Text = "X" & i.ToString
             Next
             Importa(frm, 11, False, False, True, True)
-            Assert.Contains("tributo |1001| in quanto nella sezione erario non c'è più spazio", App(frm).Info.Single())
+            Assert.Contains("tributo 1001 in quanto nella sezione erario non c'è più spazio", App(frm).Info.Single())
         End Using
     End Sub
 

@@ -57,7 +57,7 @@ Public Class ZoomTest
     End Sub
 
     <Fact>
-    Public Sub Zoom_TributiDellaSezione()
+    Public Sub Zoom_TributiDellaSezioneAnnullatoLasciaLaRiga()
         DatiBase()
         Using frm = NuovaDelega()
             frm.edItrib0.Focus()
@@ -66,6 +66,13 @@ Public Class ZoomTest
             Assert.Equal({"DM10"}, lstCodici)
             Assert.Equal("DM10", frm.edItrib0.Text)
             Assert.Equal("1", frm.lbIprogr0.Text)
+            Digita(frm.edIdeb0, "250")
+            frm.edItrib0.Focus()
+            AlDialogo(Of FRMZOOM)(Sub(z) z.cmdAnnulla.PerformClick())
+            frm.tlbZoom.PerformClick()
+            Assert.True(NessunaAttesa())
+            Assert.Equal("DM10", frm.edItrib0.Text)
+            Assert.Equal(250D, NTSCDec(frm.edIdeb0.Text))
             frm.tsf24.SelectedTabPageIndex = 2
             frm.edPtrib0.Focus()
             lstCodici = Scegli("CM10")
@@ -90,7 +97,7 @@ Public Class ZoomTest
     End Sub
 
     <Fact>
-    Public Sub Zoom_ComuniNeiDatiDelFileF24()
+    Public Sub Zoom_ComuniNeiDatiDelFileF24AnnullatoNonCopiaIlPrecedente()
         DatiBase()
         Using frm = ApriSchermo()
             Using df As FRMF4DF24 = frm.NTSNewFormModal("FRMF4DF24")
@@ -98,7 +105,15 @@ Public Class ZoomTest
                 df.InitEntity(frm.oCleGest)
                 df.Show()
                 Application.DoEvents()
+                df.edComuneNascita.Focus()
+                Scegli("F205")
+                df.Zoom()
+                Assert.Equal("MILANO", df.edComuneNascita.Text)
                 df.edComuneResidenza.Focus()
+                AlDialogo(Of FRMZOOM)(Sub(z) z.cmdAnnulla.PerformClick())
+                df.Zoom()
+                Assert.True(NessunaAttesa())
+                Assert.Equal("", df.edComuneResidenza.Text)
                 Scegli("F205")
                 df.Zoom()
                 Assert.Equal("MILANO", df.edComuneResidenza.Text)
@@ -109,12 +124,14 @@ Public Class ZoomTest
     End Sub
 
     <Fact>
-    Public Sub Guida_F1MostraLArgomentoDelloSchermo()
+    Public Sub Guida_MostraLArgomentoDelloSchermo()
         DatiBase()
         Using frm = NuovaDelega()
-            ' F1 as the keyboard gives it (tlbGuida sends it with SendKeys).
-            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, New Object() {New KeyEventArgs(Keys.F1)})
+            frm.edEtrib0.Focus()
+            frm.tlbGuida.PerformClick()
+            Application.DoEvents()
             Assert.Contains("FRMF4GEST", App(frm).Info.Single())
+            Assert.Equal("", frm.edEtrib0.Text)
         End Using
     End Sub
 
