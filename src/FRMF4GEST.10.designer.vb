@@ -12,7 +12,7 @@ Partial Class FRMF4GEST
         '
         'ckLsaldo3
         '
-        Me.ckLsaldo3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ckLsaldo3.Cursor = System.Windows.Forms.Cursors.Default
         Me.ckLsaldo3.Enabled = False
         Me.ckLsaldo3.Location = New System.Drawing.Point(150, 291)
         Me.ckLsaldo3.Name = "ckLsaldo3"
@@ -115,7 +115,7 @@ Partial Class FRMF4GEST
         '
         'ckLacc1
         '
-        Me.ckLacc1.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.ckLacc1.Cursor = System.Windows.Forms.Cursors.Default
         Me.ckLacc1.Enabled = False
         Me.ckLacc1.Location = New System.Drawing.Point(123, 251)
         Me.ckLacc1.Name = "ckLacc1"
@@ -158,7 +158,7 @@ Partial Class FRMF4GEST
         '
         'ckLvar3
         '
-        Me.ckLvar3.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.ckLvar3.Cursor = System.Windows.Forms.Cursors.Default
         Me.ckLvar3.Enabled = False
         Me.ckLvar3.Location = New System.Drawing.Point(96, 291)
         Me.ckLvar3.Name = "ckLvar3"
@@ -261,7 +261,7 @@ Partial Class FRMF4GEST
         '
         'ckLrav1
         '
-        Me.ckLrav1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ckLrav1.Cursor = System.Windows.Forms.Cursors.Default
         Me.ckLrav1.Enabled = False
         Me.ckLrav1.Location = New System.Drawing.Point(69, 251)
         Me.ckLrav1.Name = "ckLrav1"

@@ -89,7 +89,7 @@ Partial Public Class FRMF4GEST
                     End Select
                     pnErario.Controls("edEanno" & j.ToString).Text = nAnno.ToString
 
-                    pnErario.Controls("edEdeb" & j.ToString).Text = nImporto.ToString
+                    pnErario.Controls("edEdeb" & j.ToString).Text = Format(ArrDbl(nImporto, oMenu.TrovaNdec(0)), "#,##0.00")
                     pnErario.Controls("edEcred" & j.ToString).Text = "0"
                     If bAccorpa Then
                         pnErario.Controls("edEnote" & j.ToString).Text = "Accorpato" & " - anno: " & nAnno.ToString & ", mese: " & nMese.ToString

@@ -154,7 +154,7 @@ Partial Class FRMF4GEST
         Me.fmDefinitiva.ShowCaption = False
         Me.fmDefinitiva.Size = New System.Drawing.Size(180, 32)
         Me.fmDefinitiva.TabIndex = 112
-        Me.ckDefinitiva.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.ckDefinitiva.Cursor = System.Windows.Forms.Cursors.Default
         Me.ckDefinitiva.Location = New System.Drawing.Point(26, 5)
         Me.ckDefinitiva.Name = "ckDefinitiva"
         Me.ckDefinitiva.NTSCheckValue = "S"

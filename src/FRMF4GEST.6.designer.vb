@@ -171,7 +171,7 @@ Partial Class FRMF4GEST
         '
         'edNsede1
         '
-        Me.edNsede1.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edNsede1.Cursor = System.Windows.Forms.Cursors.Default
         Me.edNsede1.Enabled = False
         Me.edNsede1.Location = New System.Drawing.Point(103, 82)
         Me.edNsede1.Name = "edNsede1"
@@ -657,7 +657,7 @@ Partial Class FRMF4GEST
         '
         'edNnum2
         '
-        Me.edNnum2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edNnum2.Cursor = System.Windows.Forms.Cursors.Default
 
     End Sub
 

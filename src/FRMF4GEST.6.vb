@@ -459,7 +459,7 @@ Partial Public Class FRMF4GEST
         '
         'edLdetr
         '
-        Me.edLdetr.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edLdetr.Cursor = System.Windows.Forms.Cursors.Default
         Me.edLdetr.Enabled = False
         Me.edLdetr.Location = New System.Drawing.Point(238, 328)
         Me.edLdetr.Name = "edLdetr"

@@ -231,7 +231,7 @@ Partial Class FRMF4GEST
 		Me.edItrib3.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.edItrib3.Size = New System.Drawing.Size(73, 20)
 		Me.edItrib3.TabIndex = 172
-		Me.edItrib2.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.edItrib2.Cursor = System.Windows.Forms.Cursors.Default
 		Me.edItrib2.Location = New System.Drawing.Point(88, 339)
 		Me.edItrib2.Name = "edItrib2"
 		Me.edItrib2.NTSDbField = ""
@@ -437,7 +437,7 @@ Partial Class FRMF4GEST
 		Me.edEnote5.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.edEnote5.Size = New System.Drawing.Size(227, 20)
 		Me.edEnote5.TabIndex = 156
-		Me.edEnote4.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.edEnote4.Cursor = System.Windows.Forms.Cursors.Default
 		Me.edEnote4.Enabled = False
 		Me.edEnote4.Location = New System.Drawing.Point(789, 139)
 		Me.edEnote4.Name = "edEnote4"
@@ -452,7 +452,7 @@ Partial Class FRMF4GEST
 		Me.edEnote4.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.edEnote4.Size = New System.Drawing.Size(227, 20)
 		Me.edEnote4.TabIndex = 155
-		Me.edEnote3.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.edEnote3.Cursor = System.Windows.Forms.Cursors.Default
 		Me.edEnote3.Enabled = False
 		Me.edEnote3.Location = New System.Drawing.Point(789, 119)
 		Me.edEnote3.Name = "edEnote3"

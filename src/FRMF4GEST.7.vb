@@ -170,7 +170,7 @@ Partial Class FRMF4GEST
         edRanno0.RightToLeft = System.Windows.Forms.RightToLeft.No
         edRanno0.Size = New System.Drawing.Size(65, 20)
         edRanno0.TabIndex = 179
-        edRrate3.Cursor = System.Windows.Forms.Cursors.Hand
+        edRrate3.Cursor = System.Windows.Forms.Cursors.Default
         edRrate3.EditValue = ""
         edRrate3.Enabled = False
         edRrate3.Location = New System.Drawing.Point(322, 119)
@@ -234,7 +234,7 @@ Partial Class FRMF4GEST
         edRrate1.RightToLeft = System.Windows.Forms.RightToLeft.No
         edRrate1.Size = New System.Drawing.Size(77, 20)
         edRrate1.TabIndex = 175
-        edRrate0.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        edRrate0.Cursor = System.Windows.Forms.Cursors.Default
         edRrate0.EditValue = ""
         edRrate0.Enabled = False
         edRrate0.Location = New System.Drawing.Point(322, 59)

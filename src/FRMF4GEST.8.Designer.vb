@@ -313,7 +313,7 @@ Partial Class FRMF4GEST
         '
         'edEdeb5
         '
-        Me.edEdeb5.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edEdeb5.Cursor = System.Windows.Forms.Cursors.Default
         Me.edEdeb5.Enabled = False
         Me.edEdeb5.Location = New System.Drawing.Point(399, 159)
         Me.edEdeb5.Name = "edEdeb5"
@@ -618,7 +618,7 @@ Partial Class FRMF4GEST
         '
         'edErate5
         '
-        Me.edErate5.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edErate5.Cursor = System.Windows.Forms.Cursors.Default
         Me.edErate5.EditValue = ""
         Me.edErate5.Enabled = False
         Me.edErate5.Location = New System.Drawing.Point(245, 159)

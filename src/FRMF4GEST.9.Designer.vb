@@ -117,7 +117,7 @@ Partial Class FRMF4GEST
         '
         'edLcred1
         '
-        Me.edLcred1.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edLcred1.Cursor = System.Windows.Forms.Cursors.Default
         Me.edLcred1.Enabled = False
         Me.edLcred1.Location = New System.Drawing.Point(605, 250)
         Me.edLcred1.Name = "edLcred1"
@@ -480,7 +480,7 @@ Partial Class FRMF4GEST
         '
         'edLtrib2
         '
-        Me.edLtrib2.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edLtrib2.Cursor = System.Windows.Forms.Cursors.Default
         Me.edLtrib2.Location = New System.Drawing.Point(238, 270)
         Me.edLtrib2.Name = "edLtrib2"
         Me.edLtrib2.NTSDbField = ""

@@ -32,7 +32,7 @@ Partial Public Class FRMF4GEST
 #End If
 
         ' Each tag is read as the first 10 characters of an event, so a shorter event string is
-        ' ignored rather than passed to Substring.
+        ' ignored, and a shorter part of it matches no tag.
         If e.TipoEvento.Trim.Length < 10 Then
             Exit Sub
         End If
@@ -41,7 +41,7 @@ Partial Public Class FRMF4GEST
         ' characters long, and e.Message carries the file to show.
         aEventi = e.TipoEvento.Split("|")
         For i = 0 To aEventi.Length - 1
-            Select Case aEventi(i).Substring(0, 10)
+            Select Case Microsoft.VisualBasic.Left(aEventi(i), 10)
                 Case "SHOW_FILE:"
                     '  apri file passato dalla bnl4risp
                     If Not CLN__STD.IsBis Then

@@ -113,7 +113,7 @@ Partial Class FRMF4IMPO
         '
         'edAnno
         '
-        Me.edAnno.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edAnno.Cursor = System.Windows.Forms.Cursors.Default
         Me.edAnno.EditValue = ""
         Me.edAnno.Location = New System.Drawing.Point(167, 21)
         Me.edAnno.Name = "edAnno"

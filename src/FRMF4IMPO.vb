@@ -14,8 +14,8 @@ Partial Public Class FRMF4IMPO
     Public bAnnullato As Boolean = True
 
     ''' <summary>
-    ''' The caller sets nMese and nAnno before the form loads, and Load copies them into the
-    ''' controls.
+    ''' The caller sets nMese and nAnno (the slip's month of payment) before the form loads, and
+    ''' Load proposes the month before: December of the year before for January.
     ''' </summary>
     Public nMese As Integer = 0
     Public nAnno As Integer = 0
@@ -105,8 +105,8 @@ Partial Public Class FRMF4IMPO
 
             ' Frase per la gestione dello stato dei controlli (abilitazione/visibilità) attraverso le tabelle Ditte e Utenti
             Call GctlSetRoules()
-            edAnno.Text = nAnno.ToString
-            cbPeriodo.SelectedValue = (nMese - 1).ToString
+            edAnno.Text = IIf(nMese = 1, nAnno - 1, nAnno).ToString
+            cbPeriodo.SelectedValue = IIf(nMese = 1, 12, nMese - 1).ToString
 
             ' LEGGO IL VALORE SETTING SE DEVE ESSERE RAGGRUPPATO PER TRIBUTO O PER DETTAGLIO
             ckRaggruppa.Checked = oMenu.GetSettingBus("BSF4GEST", "OPZIONI", ".", "AccorpaRitenute", "-1", " ", "-1")

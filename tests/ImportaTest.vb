@@ -152,10 +152,26 @@ Public Class ImportaTest
         End Using
     End Sub
 
+    ''' <summary>The month before the slip's is proposed, December of the year before for January.</summary>
+    Private Shared Function PeriodoProposto(ByVal frm As FRMF4GEST) As String
+        Dim strProposto As String = ""
+        AlDialogo(Of FRMF4IMPO)(Sub(d)
+                                     strProposto = d.edAnno.Text & "/" & NTSCStr(d.cbPeriodo.SelectedValue)
+                                     d.cmdAnnulla.PerformClick()
+                                 End Sub)
+        frm.tlbElabora.PerformClick()
+        Return strProposto
+    End Function
+
     <Fact>
-    Public Sub Periodo_AccontoEscludeLeRitenuteUnMeseLeRiammette()
+    Public Sub Periodo_MesePrimaPropostoAccontoEscludeLeRitenute()
         DatiBase()
+        Using frm = ApriSchermo()
+            Nuova(frm, 2027, 1)
+            Assert.Equal("2026/12", PeriodoProposto(frm))
+        End Using
         Using frm = NuovaDicembre()
+            Assert.Equal("2026/11", PeriodoProposto(frm))
             Dim bDopoAcconto As Boolean = True
             Dim bDopoMese As Boolean = False
             AlDialogo(Of FRMF4IMPO)(Sub(d)
