@@ -52,7 +52,7 @@ Partial Public Class FRMF4CRCO
     Public dImporto As Decimal = 0
     Public strDitta As String = ""
     Public oCleGest As CLEF4GEST
-    Public Overridable Sub FRMF4IMPO_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Overridable Sub FRMF4CRCO_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ncrediva As Decimal = 0
         Dim ncrednew As Decimal = 0
         Dim nusf24 As Decimal = 0

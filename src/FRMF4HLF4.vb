@@ -88,7 +88,7 @@ Public Class FRMF4HLF4
         AddHandler Me.oCleGest.RemoteEvent, AddressOf Me.GestisciEventiEntity
     End Sub
 
-    Public Overridable Sub FRMFAHLF4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Overridable Sub FRMF4HLF4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             InitControls()
@@ -116,7 +116,7 @@ Public Class FRMF4HLF4
 
     End Sub
 
-    Public Overridable Sub FRMFAHLF4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Public Overridable Sub FRMF4HLF4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Try
 
             If e.KeyCode = Keys.Enter Then
