@@ -65,8 +65,6 @@ Public Class FRMF4DF24
 
     'Inizializza i menu ed i controlli associati
     Public Function Init(ByRef Menu As CLE__MENU, ByRef Param As CLE__CLDP, Optional ByVal Ditta As String = "", Optional ByRef SharedControls As CLE__EVNT = Nothing) As Boolean
-        Dim i As Integer                                                'Contatore
-
         'Inizializza il Menu
         oMenu = Menu
         oApp = oMenu.App
@@ -94,8 +92,6 @@ Public Class FRMF4DF24
     Public Overridable Sub InitControls()
         ' Paired with the call at the end, around setting the controls' parameters.
         InitControlsBeginEndInit(Me, False)
-
-        Dim datBSBeniDF As New DataTable                                           'Data per le tabelle
         Try
 
             'Casella edit di testo
@@ -266,8 +262,6 @@ Public Class FRMF4DF24
 
     'Shortcut da tastiera
     Public Overridable Sub FRMF4DF24_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim ctlCurrent As Control = Nothing
-
         Try
 
             ' F5 opens the zoom only with no Ctrl, Alt or Shift held down.

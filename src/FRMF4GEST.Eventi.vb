@@ -12,10 +12,6 @@ Partial Public Class FRMF4GEST
 
         Dim aEventi() As String
         Dim i As Integer = 0
-        Dim n As Integer = 0
-        Dim oCleVari As CLE__CLDP
-        Dim strNomeT As String = ""
-        oCleVari = Nothing
 
         ' Only events raised for this form are handled. Anything else returns before the base
         ' handler runs.

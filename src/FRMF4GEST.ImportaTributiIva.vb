@@ -16,7 +16,7 @@ Partial Public Class FRMF4GEST
     ''' </summary>
     Public Overridable Function ImportaTributiIva(ByVal nAnno As Integer, ByVal nMese As Integer, _
     ByVal strMentri As String) As Boolean
-        Dim i As Integer = 0, nriga As Integer = 0, nCampo As Integer
+        Dim i As Integer = 0, nriga As Integer = 0
         Dim nDelAnno As Integer = 0, nDelMese As Integer = 0, nDelNum As Integer = 0
         Dim strTrovato As String = "", strEprogrTrovato As String = "", strErrore As String
         Dim strTrib As String = ""

@@ -20,7 +20,6 @@ Partial Public Class FRMF4GEST
         Dim nImporto As Decimal = 0
         Dim strWhere As String = ""
         Dim strTributo As String = ""
-        Dim strTippag As String = ""
         Dim strMsg As String = ""
         dtPag = New DataTable
         Try

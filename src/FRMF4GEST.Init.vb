@@ -97,8 +97,6 @@ Partial Public Class FRMF4GEST
 
         Dim oDyn As Object
         Dim sErrDyn As String
-        Dim sNome As String
-        Dim sEnvVar As String
 
         oMenu = Menu
         ' oApp must be set before the company fallback and the object creation below, since both

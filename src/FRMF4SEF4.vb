@@ -109,9 +109,8 @@ Partial Public Class FRMF4SEF4
         End Try
     End Sub
 
-    Public Overridable Sub FRMF4SEF24_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Public Overridable Sub FRMF4SEF4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Dim ErrorMsg As String
-        Dim c As Control = Nothing
         Try
 
             ' Only a plain F5 opens the lookup; Handled stops the key from going further.
