@@ -136,7 +136,7 @@ Partial Public Class FRMF4GEST
 
             ' The handler is attached before Init so that any event raised during initialisation
             ' already reaches GestisciEventiEntity.
-            AddHandler CType(oCleGest, CLE__BASN).RemoteEvent, AddressOf GestisciEventiEntity
+            AddHandler oCleGest.RemoteEvent, AddressOf GestisciEventiEntity
             ' A failed Init returns False with no message shown here. The event handler added
             ' above stays attached.
             If oCleGest.Init(oApp, oScript, oMenu.oCleComm, , bRemoting, strRemoteServer, strRemotePort) = False Then Return False

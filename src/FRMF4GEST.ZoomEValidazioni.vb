@@ -17,9 +17,9 @@ Partial Public Class FRMF4GEST
 
         Try
             ''Gestione presenti nella F4 generica
-            If CType(edConto, NTSTextBox).Focused Then
+            If edConto.Focused Then
                 SetFastZoom(edConto.Text, oMyZoom)
-                NTSZOOM.strIn = CType(edConto, NTSTextBox).Text
+                NTSZOOM.strIn = edConto.Text
                 oMyZoom.bVisGriglia = True
                 oMyZoom.bTipoProposto = True
                 oMyZoom.nMastro = 0
@@ -28,59 +28,55 @@ Partial Public Class FRMF4GEST
                 oMyZoom.strTipo = "C"
 
                 NTSZOOM.ZoomStrIn("ZOOMANAGRA", DittaCorrente, oMyZoom)
-                If NTSZOOM.strIn <> CType(edConto, NTSTextBox).Text Then
-                    CType(edConto, NTSTextBox).NTSTextDB = NTSZOOM.strIn
+                If NTSZOOM.strIn <> edConto.Text Then
+                    edConto.NTSTextDB = NTSZOOM.strIn
                 End If
 
-            ElseIf CType(edCab, NTSTextBox).Focused Then
+            ElseIf edCab.Focused Then
                 'Codice cab
                 If NTSCInt(edAbi.Text) = 0 Then
                     oApp.MsgBoxInfo(oApp.Tr(Me, 128940480398818394, "Indicare il codice Abi prima di passare alla selezione di un codice Cab."))
-                    CType(edAbi, NTSTextBox).Focus()
+                    edAbi.Focus()
                     Exit Sub
                 End If
                 SetFastZoom(edCab.Text, oMyZoom)
                 ' The Abi code is passed to ZOOMABICAB through strDescr to restrict the list of
                 ' Cab codes.
-                oMyZoom.strDescr = CType(edAbi, NTSTextBox).Text
+                oMyZoom.strDescr = edAbi.Text
                 ' strIn is cleared so the lookup opens without a preselected value. The field is
                 ' then written only if the returned code differs from what is already there.
                 NTSZOOM.strIn = ""
                 NTSZOOM.ZoomStrIn("ZOOMABICAB", DittaCorrente, oMyZoom)
-                If NTSZOOM.strIn <> CType(edCab, NTSTextBox).Text Then
-                    CType(edCab, NTSTextBox).NTSTextDB = NTSZOOM.strIn
+                If NTSZOOM.strIn <> edCab.Text Then
+                    edCab.NTSTextDB = NTSZOOM.strIn
                 End If
 
-            ElseIf CType(edCabbon, NTSTextBox).Focused Then
+            ElseIf edCabbon.Focused Then
                 ''Helpit accenta in GS il codice abi-cab bonif.
                 'Codice cab
                 If NTSCInt(edAbibon.Text) = 0 Then
                     oApp.MsgBoxInfo(oApp.Tr(Me, 128940486298225814, "Indicare il codice Abi bonif. prima di passare alla selezione di un codice Cab bonif."))
-                    CType(edAbibon, NTSTextBox).Focus()
+                    edAbibon.Focus()
                     Exit Sub
                 End If
                 SetFastZoom(edCabbon.Text, oMyZoom)
-                oMyZoom.strDescr = CType(edAbibon, NTSTextBox).Text
+                oMyZoom.strDescr = edAbibon.Text
                 NTSZOOM.strIn = ""
                 NTSZOOM.ZoomStrIn("ZOOMABICAB", DittaCorrente, oMyZoom)
-                If NTSZOOM.strIn <> CType(edCabbon, NTSTextBox).Text Then
-                    CType(edCabbon, NTSTextBox).NTSTextDB = NTSZOOM.strIn
+                If NTSZOOM.strIn <> edCabbon.Text Then
+                    edCabbon.NTSTextDB = NTSZOOM.strIn
                 End If
 
             Else
-                Dim oCtrl As Object
-                Dim oBase2 As System.Windows.Forms.Control
                 Dim strtipo As String
-                oCtrl = NTSFindControlForZoom()
-                oBase2 = NTSFindControlForZoom()
                 ' Mid is 1-based. For a name like "edEtrib1", characters 4-7 are "trib", and
                 ' character 3 is the section letter read below.
-                If Mid(oBase2.Name.ToLower, 4, 4) = "trib" Then
-                    SetFastZoom(CType(oCtrl, NTSTextBoxStr).Text, oMyZoom)
+                If Mid(oBase.Name.ToLower, 4, 4) = "trib" Then
+                    SetFastZoom(CType(oBase, NTSTextBoxStr).Text, oMyZoom)
                     ' The section letter selects the section and subsection passed to the tax-code
                     ' lookup. N and P share section 6 and differ only by subsection. L is the only
                     ' one with subsection 0.
-                    strtipo = Mid(oBase2.Name, 3, 1).ToUpper
+                    strtipo = Mid(oBase.Name, 3, 1).ToUpper
                     If strtipo = "E" Then
                         nSez = 2
                         nSottoSez = 1
@@ -107,8 +103,8 @@ Partial Public Class FRMF4GEST
                     oMyZoom.nEscomp = nSottoSez
                     NTSZOOM.strIn = ""
                     NTSZOOM.ZoomStrIn("ZOOMTRIBUTI", DittaCorrente, oMyZoom)
-                    If NTSZOOM.strIn <> CType(oCtrl, NTSTextBoxStr).Text Then
-                        CType(oCtrl, NTSTextBoxStr).NTSTextDB = NTSZOOM.strIn
+                    If NTSZOOM.strIn <> CType(oBase, NTSTextBoxStr).Text Then
+                        CType(oBase, NTSTextBoxStr).NTSTextDB = NTSZOOM.strIn
                     End If
                 Else
                     NTSCallStandardZoom()
@@ -243,7 +239,7 @@ Partial Public Class FRMF4GEST
                         ' An invalid value is reset to 0 rather than kept. Focus is moved back to
                         ' the field only when the first tab page is showing.
                         CType(sender, NTSTextBoxNum).Text = "0"
-                        If CType(tsf24, NTSTabControl).SelectedTabPageIndex = 0 Then
+                        If tsf24.SelectedTabPageIndex = 0 Then
                             CType(sender, NTSTextBox).Focus()
                         End If
                     End If
@@ -271,7 +267,7 @@ Partial Public Class FRMF4GEST
             ' works for names ending in a single digit 0-9; "edEdeb3" gives row 3, but a two-digit
             ' suffix such as "edEdeb12" would give row 2.
             nNum = NTSCInt(strNome.Substring(strNome.Length - 1))
-            If NTSCDec(CType(pnErario, NTSPanel).Controls("edEdeb" & nNum.ToString).Text) <> 0 Then
+            If NTSCDec(pnErario.Controls("edEdeb" & nNum.ToString).Text) <> 0 Then
                 ' The two flags are shared by every row and every section of the form. A debit
                 ' clears its matching credit only once some credit field has been validated with a
                 ' non-zero amount, and the reverse holds for credits. Both start as False.
@@ -280,7 +276,7 @@ Partial Public Class FRMF4GEST
                     ' The matching credit is looked up by name among the direct children of
                     ' pnErario, so the debit and credit of a row must sit directly on that panel
                     ' under these exact names.
-                    CType(pnErario, NTSPanel).Controls("edEcred" & nNum.ToString).Text = "0"
+                    pnErario.Controls("edEcred" & nNum.ToString).Text = "0"
                 End If
                 bAzzeraEdeb = True
             End If
@@ -302,10 +298,10 @@ Partial Public Class FRMF4GEST
             If Not CType(sender, NTSTextBoxNum).Enabled Then Exit Sub
             strNome = CType(sender, NTSTextBoxNum).Name
             nNum = NTSCInt(strNome.Substring(strNome.Length - 1))
-            If NTSCDec(CType(pnErario, NTSPanel).Controls("edEcred" & nNum.ToString).Text) <> 0 Then
+            If NTSCDec(pnErario.Controls("edEcred" & nNum.ToString).Text) <> 0 Then
                 bAzzeraEcred = False
                 If bAzzeraEdeb = True Then
-                    CType(pnErario, NTSPanel).Controls("edEdeb" & nNum.ToString).Text = "0"
+                    pnErario.Controls("edEdeb" & nNum.ToString).Text = "0"
                 End If
                 bAzzeraEcred = True
             End If
@@ -340,7 +336,7 @@ Partial Public Class FRMF4GEST
             If CType(sender, NTSTextBoxNum).Text.Length < 5 Then
                 oApp.MsgBoxErr(oApp.Tr(Me, 128941336813675298, "Il campo periodo di riferimento 'da mm/aaaa' deve contenere un valore che identifichi mese e anno secondo il formato mmaaaa."))
                 CType(sender, NTSTextBoxNum).Text = "0"
-                If CType(tsf24, NTSTabControl).SelectedTabPageIndex = 0 Then
+                If tsf24.SelectedTabPageIndex = 0 Then
                     CType(sender, NTSTextBox).Focus()
                 End If
                 Exit Sub
@@ -351,7 +347,7 @@ Partial Public Class FRMF4GEST
                 If nTmp < 1900 Or nTmp > 2099 Then
                     oApp.MsgBoxErr(oApp.Tr(Me, 128941336741316648, "Per il campo periodo di riferimento 'da mm/aaaa' le ultime 4 cifre devono essere un numero compreso tra 1900 e 2099."))
                     CType(sender, NTSTextBoxNum).Text = "0"
-                    If CType(tsf24, NTSTabControl).SelectedTabPageIndex = 0 Then
+                    If tsf24.SelectedTabPageIndex = 0 Then
                         CType(sender, NTSTextBox).Focus()
                     End If
                     Exit Sub
@@ -363,7 +359,7 @@ Partial Public Class FRMF4GEST
                     If Int(nTmp / 10000) > 12 Then
                         oApp.MsgBoxErr(oApp.Tr(Me, 128941336783101083, "Per il campo periodo di riferimento 'da mm/aaaa' le prime cifre (escuse le ultime 4) devono rappresentare un numero tra 1 e 12."))
                         CType(sender, NTSTextBoxNum).Text = "0"
-                        If CType(tsf24, NTSTabControl).SelectedTabPageIndex = 0 Then
+                        If tsf24.SelectedTabPageIndex = 0 Then
                             CType(sender, NTSTextBox).Focus()
                         End If
                         Exit Sub
@@ -387,7 +383,7 @@ Partial Public Class FRMF4GEST
             If CType(sender, NTSTextBoxNum).Text.Length < 5 Then
                 oApp.MsgBoxErr(oApp.Tr(Me, 128941345686229828, "Il campo periodo di riferimento 'a mm/aaaa' deve contenere un valore che identifichi mese e anno secondo il formato mmaaaa."))
                 CType(sender, NTSTextBoxNum).Text = "0"
-                If CType(tsf24, NTSTabControl).SelectedTabPageIndex = 0 Then
+                If tsf24.SelectedTabPageIndex = 0 Then
                     CType(sender, NTSTextBox).Focus()
                 End If
                 Exit Sub
@@ -396,7 +392,7 @@ Partial Public Class FRMF4GEST
                 If nTmp < 1900 Or nTmp > 2099 Then
                     oApp.MsgBoxErr(oApp.Tr(Me, 128941345797792328, "Per il campo periodo di riferimento 'a mm/aaaa' le ultime 4 cifre devono essere un numero compreso tra 1900 e 2099."))
                     CType(sender, NTSTextBoxNum).Text = "0"
-                    If CType(tsf24, NTSTabControl).SelectedTabPageIndex = 0 Then
+                    If tsf24.SelectedTabPageIndex = 0 Then
                         CType(sender, NTSTextBox).Focus()
                     End If
                     Exit Sub
@@ -407,7 +403,7 @@ Partial Public Class FRMF4GEST
                     If Int(nTmp / 10000) > 12 Then
                         oApp.MsgBoxErr(oApp.Tr(Me, 128941345889511078, "Per il campo periodo di riferimento 'a mm/aaaa' le prime cifre (escuse le ultime 4) devono rappresentare un numero tra 1 e 12."))
                         CType(sender, NTSTextBoxNum).Text = "0"
-                        If CType(tsf24, NTSTabControl).SelectedTabPageIndex = 0 Then
+                        If tsf24.SelectedTabPageIndex = 0 Then
                             CType(sender, NTSTextBox).Focus()
                         End If
                         Exit Sub
@@ -428,10 +424,10 @@ Partial Public Class FRMF4GEST
             If Not CType(sender, NTSTextBoxNum).Enabled Then Exit Sub
             strNome = CType(sender, NTSTextBoxNum).Name
             nNum = NTSCInt(strNome.Substring(strNome.Length - 1))
-            If NTSCDec(CType(pnErario, NTSPanel).Controls("edIdeb" & nNum.ToString).Text) <> 0 Then
+            If NTSCDec(pnErario.Controls("edIdeb" & nNum.ToString).Text) <> 0 Then
                 bAzzeraEdeb = False
                 If bAzzeraEcred = True Then
-                    CType(pnErario, NTSPanel).Controls("edIcred" & nNum.ToString).Text = "0"
+                    pnErario.Controls("edIcred" & nNum.ToString).Text = "0"
                 End If
                 bAzzeraEdeb = True
             End If
@@ -450,10 +446,10 @@ Partial Public Class FRMF4GEST
             If Not CType(sender, NTSTextBoxNum).Enabled Then Exit Sub
             strNome = CType(sender, NTSTextBoxNum).Name
             nNum = NTSCInt(strNome.Substring(strNome.Length - 1))
-            If NTSCDec(CType(pnErario, NTSPanel).Controls("edIcred" & nNum.ToString).Text) <> 0 Then
+            If NTSCDec(pnErario.Controls("edIcred" & nNum.ToString).Text) <> 0 Then
                 bAzzeraEcred = False
                 If bAzzeraEdeb = True Then
-                    CType(pnErario, NTSPanel).Controls("edIdeb" & nNum.ToString).Text = "0"
+                    pnErario.Controls("edIdeb" & nNum.ToString).Text = "0"
                 End If
                 bAzzeraEcred = True
             End If
@@ -484,10 +480,10 @@ Partial Public Class FRMF4GEST
             nNum = NTSCInt(strNome.Substring(strNome.Length - 1))
             ' The R section pairs live directly on pnICI, not on pnErario. The same name rule
             ' applies: "edRdeb" or "edRcred" plus the single-digit row.
-            If NTSCDec(CType(pnICI, NTSGroupBox).Controls("edRdeb" & nNum.ToString).Text) <> 0 Then
+            If NTSCDec(pnICI.Controls("edRdeb" & nNum.ToString).Text) <> 0 Then
                 bAzzeraEdeb = False
                 If bAzzeraEcred = True Then
-                    CType(pnICI, NTSGroupBox).Controls("edRcred" & nNum.ToString).Text = "0"
+                    pnICI.Controls("edRcred" & nNum.ToString).Text = "0"
                 End If
                 bAzzeraEdeb = True
             End If
@@ -506,10 +502,10 @@ Partial Public Class FRMF4GEST
             If Not CType(sender, NTSTextBoxNum).Enabled Then Exit Sub
             strNome = CType(sender, NTSTextBoxNum).Name
             nNum = NTSCInt(strNome.Substring(strNome.Length - 1))
-            If NTSCDec(CType(pnICI, NTSGroupBox).Controls("edRcred" & nNum.ToString).Text) <> 0 Then
+            If NTSCDec(pnICI.Controls("edRcred" & nNum.ToString).Text) <> 0 Then
                 bAzzeraEcred = False
                 If bAzzeraEdeb = True Then
-                    CType(pnICI, NTSGroupBox).Controls("edRdeb" & nNum.ToString).Text = "0"
+                    pnICI.Controls("edRdeb" & nNum.ToString).Text = "0"
                 End If
                 bAzzeraEcred = True
             End If
@@ -537,10 +533,10 @@ Partial Public Class FRMF4GEST
             If Not CType(sender, NTSTextBoxNum).Enabled Then Exit Sub
             strNome = CType(sender, NTSTextBoxNum).Name
             nNum = NTSCInt(strNome.Substring(strNome.Length - 1))
-            If NTSCDec(CType(pnICI, NTSGroupBox).Controls("edLdeb" & nNum.ToString).Text) <> 0 Then
+            If NTSCDec(pnICI.Controls("edLdeb" & nNum.ToString).Text) <> 0 Then
                 bAzzeraEdeb = False
                 If bAzzeraEcred = True Then
-                    CType(pnICI, NTSGroupBox).Controls("edLcred" & nNum.ToString).Text = "0"
+                    pnICI.Controls("edLcred" & nNum.ToString).Text = "0"
                 End If
                 bAzzeraEdeb = True
             End If

@@ -93,7 +93,7 @@ Partial Public Class FRMF4IMPO
 
     Public Overridable Sub InitEntity(ByVal cleGest As CLEF4GEST)
         oCleGest = cleGest
-        AddHandler CType(oCleGest, CLE__BASN).RemoteEvent, AddressOf GestisciEventiEntity
+        AddHandler oCleGest.RemoteEvent, AddressOf GestisciEventiEntity
     End Sub
 
     Public Overridable Sub FRMF4IMPO_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
