@@ -97,7 +97,7 @@ Partial Public Class FRMF4GEST
 
         ' The form starts in display state (fStato False) before the company header and bank are
         ' loaded.
-        Call SetStato(0)
+        Call SetStato(OBJ__APP.ENM__STATO.Browse)
 
         Call oCleGest.IntestazioneDitta()
 
@@ -249,7 +249,7 @@ Partial Public Class FRMF4GEST
         ' Fields are cleared and edit state is set before the key labels are filled, because
         ' FileApri reads year, month and number from these labels.
         Call AzzeraCampi()
-        Call SetStato(1)
+        Call SetStato(OBJ__APP.ENM__STATO.Editing)
         lbAnno.Text = oForm.edAnno.Text
         lbMese.Text = oForm.nMese.ToString()
         lbProgr.Text = oForm.edNum.Text
@@ -501,7 +501,7 @@ Partial Public Class FRMF4GEST
         End If
 
         ' setto stato edit
-        Call SetStato(1)
+        Call SetStato(OBJ__APP.ENM__STATO.Editing)
         ' Edit state is set first, and then the fields are cleared for the new form.
         Call AzzeraCampi()
         Call BloccaSbloccaRiga("*", 0)
@@ -538,7 +538,7 @@ Partial Public Class FRMF4GEST
         Try
 
 #End If
-        ' Edits are dropped only after confirmation. SetStato(0) returns the form to display
+        ' Edits are dropped only after confirmation. SetStato(Browse) returns the form to display
         ' state.
         If oCleGest.bNew Then
             dRes = oApp.MsgBoxInfoYesNo_DefNo(oApp.Tr(Me, 128956639618827615, "Annullare la delega che si sta inserendo?"))
@@ -550,7 +550,7 @@ Partial Public Class FRMF4GEST
             Exit Sub
         End If
 
-        Call SetStato(0)
+        Call SetStato(OBJ__APP.ENM__STATO.Browse)
 #If Not Debug Then
         Catch exc As Exception
             Dim strMsgErr As String = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)

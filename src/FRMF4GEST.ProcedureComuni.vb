@@ -144,10 +144,10 @@ Partial Public Class FRMF4GEST
     Public Overridable Sub SetStato(ByVal nStato As Integer)
         Try
 
-            ' Only 0 (initial) and 1 (operational) are handled; any other value leaves the toolbar
-            ' and panels unchanged.
+            ' Only Browse (initial) and Editing (operational) are handled; any other value leaves
+            ' the toolbar and panels unchanged.
             Select Case nStato
-                Case 0
+                Case OBJ__APP.ENM__STATO.Browse
                     'imposta stato INIZIALE
                     Me.fStato = False
                     GctlSetVisEnab(Me.tlbNuovo, False)
@@ -161,7 +161,7 @@ Partial Public Class FRMF4GEST
                     Me.tlbStampaf24.Enabled = False
                     Me.pnTop.Visible = False
                     Me.pnBottom.Visible = False
-                Case 1
+                Case OBJ__APP.ENM__STATO.Editing
                     'imposta stato OPERATIVO
                     Me.fStato = True
                     Me.tlbNuovo.Enabled = False
@@ -169,7 +169,7 @@ Partial Public Class FRMF4GEST
                     GctlSetVisEnab(Me.tlbSalva, False)
                     GctlSetVisEnab(Me.tlbRipristina, False)
                     ' Delete is offered only for a form that is already stored; for a new one it
-                    ' keeps the disabled state set by state 0.
+                    ' keeps the disabled state set by Browse.
                     If Me.oCleGest.bNew = False Then GctlSetVisEnab(Me.tlbCancella, False)
                     GctlSetVisEnab(Me.tlbZoom, False)
                     GctlSetVisEnab(Me.tlbElabora, False)
@@ -229,7 +229,7 @@ Partial Public Class FRMF4GEST
                     Me.strIdDeleted = ""
                     ' After a real delete the screen returns to the initial state with the panels
                     ' hidden.
-                    Me.SetStato(0)
+                    Me.SetStato(OBJ__APP.ENM__STATO.Browse)
                 End If
                 FileCancella = True
             Catch ex As Exception

@@ -122,7 +122,7 @@ Partial Public Class FRMF4GEST
     Public Overridable Sub ApriDaGest()
         Try
             AzzeraCampi()
-            SetStato(1)
+            SetStato(OBJ__APP.ENM__STATO.Editing)
             lbAnno.Text = NTSCInt(oCallParams.strParam.Substring(0, 4)).ToString
             lbMese.Text = NTSCInt(oCallParams.strParam.Substring(4, 2)).ToString
             ' Converting through NTSCInt drops leading zeros, so "0007" is shown as "7".
