@@ -72,7 +72,6 @@ Partial Public Class FRMF4GEST
         Dim ArrayNProgr(3) As Integer
         Dim ArrayNnote(3) As String
 
-        Dim Pclpente0 As String = ""
         Dim ArrayPsede(2) As String
         Dim ArrayPtrib(2) As String
         Dim ArrayPpos(2) As String
@@ -239,17 +238,12 @@ Partial Public Class FRMF4GEST
                     ArrayPProgr(ndx) = NTSCInt(pnInail.Controls("lbPProgr" & ndx.ToString).Text)
                     ArrayPnote(ndx) = pnInail.Controls("edPnote" & ndx.ToString).Text
                 End If
-
-                ' edPente0 is a single value for the whole P section, so it is read once.
-                If ndx = 0 Then
-                    Pclpente0 = edPente0.Text
-                End If
             Next
 
             ' The argument order must match FileAggiorna exactly. edLdetr sits between the L and N
             ' arrays, and strEwhere is passed on unchanged. Flags go as "S"/"N", and the status
             ' goes as "D" when definitive, otherwise "P".
-            bRes = oCleGest.FileAggiorna(NTSCInt(lbAnno.Text), NTSCInt(lbMese.Text), NTSCInt(lbProgr.Text), edDatscad.Text, edDatpag.Text, NTSCDec(lbDestotale.Text), NTSCInt(edAbi.Text), NTSCInt(edCab.Text), edBanc1.Text, edBanc2.Text, NTSCInt(edAbibon.Text), NTSCInt(edCabbon.Text), edCcbon.Text, edFirma.Text, IIf(ckImpnonsol.Checked, "S", "N").ToString, IIf(ckErede.Checked, "S", "N").ToString, IIf(ckDefinitiva.Checked, "D", "P").ToString, NTSCInt(edConto.Text), edCferede.Text, edIderede.Text, edEuff.Text, edEatto.Text, ArrayEtrib, ArrayErate, ArrayEanno, ArrayEdeb, ArrayEcred, ArrayEProgr, ArrayEnote, ArrayIsede, ArrayItrib, ArrayImatr, ArrayIannoDA, ArrayIannoA, ArrayIdeb, ArrayIcred, ArrayIProgr, ArrayInote, ArrayRreg, ArrayRtrib, ArrayRrate, ArrayRanno, ArrayRdeb, ArrayRcred, ArrayRProgr, ArrayRnote, ArrayLente, ArrayLrav, ArrayLvar, ArrayLacc, ArrayLsaldo, ArrayLimm, ArrayLtrib, ArrayLrate, ArrayLanno, ArrayLdeb, ArrayLcred, ArrayLProgr, ArrayLnote, NTSCDec(edLdetr.Text), ArrayNtrib, ArrayNsede, ArrayNnumpos, ArrayNcc, ArrayNnum, ArrayNcaus, ArrayNdeb, ArrayNcred, ArrayNProgr, ArrayNnote, Pclpente0, ArrayPsede, ArrayPtrib, ArrayPpos, ArrayPannoDA, ArrayPannoA, ArrayPdeb, ArrayPcred, ArrayPProgr, ArrayPnote, strEwhere, NTSCInt(edTf_codbanc.Text), edIciIdOperatore.Text)
+            bRes = oCleGest.FileAggiorna(NTSCInt(lbAnno.Text), NTSCInt(lbMese.Text), NTSCInt(lbProgr.Text), edDatscad.Text, edDatpag.Text, NTSCDec(lbDestotale.Text), NTSCInt(edAbi.Text), NTSCInt(edCab.Text), edBanc1.Text, edBanc2.Text, NTSCInt(edAbibon.Text), NTSCInt(edCabbon.Text), edCcbon.Text, edFirma.Text, IIf(ckImpnonsol.Checked, "S", "N").ToString, IIf(ckErede.Checked, "S", "N").ToString, IIf(ckDefinitiva.Checked, "D", "P").ToString, NTSCInt(edConto.Text), edCferede.Text, edIderede.Text, edEuff.Text, edEatto.Text, ArrayEtrib, ArrayErate, ArrayEanno, ArrayEdeb, ArrayEcred, ArrayEProgr, ArrayEnote, ArrayIsede, ArrayItrib, ArrayImatr, ArrayIannoDA, ArrayIannoA, ArrayIdeb, ArrayIcred, ArrayIProgr, ArrayInote, ArrayRreg, ArrayRtrib, ArrayRrate, ArrayRanno, ArrayRdeb, ArrayRcred, ArrayRProgr, ArrayRnote, ArrayLente, ArrayLrav, ArrayLvar, ArrayLacc, ArrayLsaldo, ArrayLimm, ArrayLtrib, ArrayLrate, ArrayLanno, ArrayLdeb, ArrayLcred, ArrayLProgr, ArrayLnote, NTSCDec(edLdetr.Text), ArrayNtrib, ArrayNsede, ArrayNnumpos, ArrayNcc, ArrayNnum, ArrayNcaus, ArrayNdeb, ArrayNcred, ArrayNProgr, ArrayNnote, edPente0.Text, ArrayPsede, ArrayPtrib, ArrayPpos, ArrayPannoDA, ArrayPannoA, ArrayPdeb, ArrayPcred, ArrayPProgr, ArrayPnote, strEwhere, NTSCInt(edTf_codbanc.Text), edIciIdOperatore.Text)
 
             If Not bRes Then Return False
 

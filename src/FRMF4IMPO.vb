@@ -43,33 +43,33 @@ Partial Public Class FRMF4IMPO
     Public Overridable Sub InitControls()
         '
         Call InitControlsBeginEndInit(Me, False)
-        Dim dtbAbi As New DataTable
+        Dim dtbPeriodi As New DataTable
         '
         Try
             ' Codes are Short, while the change handler compares them with strings; Option Strict
             ' Off lets that comparison convert the values.
-            dtbAbi.Columns.Add("cod", GetType(Short))
-            dtbAbi.Columns.Add("val", GetType(String))
+            dtbPeriodi.Columns.Add("cod", GetType(Short))
+            dtbPeriodi.Columns.Add("val", GetType(String))
 
-            dtbAbi.Rows.Add(New Object() {1, "Gennaio"})
-            dtbAbi.Rows.Add(New Object() {2, "Febbraio"})
-            dtbAbi.Rows.Add(New Object() {3, "Marzo"})
-            dtbAbi.Rows.Add(New Object() {4, "Aprile"})
-            dtbAbi.Rows.Add(New Object() {5, "Maggio"})
-            dtbAbi.Rows.Add(New Object() {6, "Giugno"})
-            dtbAbi.Rows.Add(New Object() {7, "Luglio"})
-            dtbAbi.Rows.Add(New Object() {8, "Agosto"})
-            dtbAbi.Rows.Add(New Object() {9, "Settembre"})
-            dtbAbi.Rows.Add(New Object() {10, "Ottobre"})
-            dtbAbi.Rows.Add(New Object() {11, "Novembre"})
-            dtbAbi.Rows.Add(New Object() {12, "Dicembre"})
+            dtbPeriodi.Rows.Add(New Object() {1, "Gennaio"})
+            dtbPeriodi.Rows.Add(New Object() {2, "Febbraio"})
+            dtbPeriodi.Rows.Add(New Object() {3, "Marzo"})
+            dtbPeriodi.Rows.Add(New Object() {4, "Aprile"})
+            dtbPeriodi.Rows.Add(New Object() {5, "Maggio"})
+            dtbPeriodi.Rows.Add(New Object() {6, "Giugno"})
+            dtbPeriodi.Rows.Add(New Object() {7, "Luglio"})
+            dtbPeriodi.Rows.Add(New Object() {8, "Agosto"})
+            dtbPeriodi.Rows.Add(New Object() {9, "Settembre"})
+            dtbPeriodi.Rows.Add(New Object() {10, "Ottobre"})
+            dtbPeriodi.Rows.Add(New Object() {11, "Novembre"})
+            dtbPeriodi.Rows.Add(New Object() {12, "Dicembre"})
             ' Code 13 is not a month but the December advance, which the change handler treats
             ' apart.
-            dtbAbi.Rows.Add(New Object() {13, "Acconto di dicembre"})
+            dtbPeriodi.Rows.Add(New Object() {13, "Acconto di dicembre"})
 
-            dtbAbi.AcceptChanges()
+            dtbPeriodi.AcceptChanges()
 
-            cbPeriodo.DataSource = dtbAbi
+            cbPeriodo.DataSource = dtbPeriodi
             cbPeriodo.ValueMember = "cod"
             cbPeriodo.DisplayMember = "val"
             'CONTROLLI
