@@ -10,10 +10,6 @@ Imports SytaVan.CLE__PATB
 Public Class FRMF4DF24
     Inherits FRM__CHIL
 
-#Region "Declare Controls"
-
-#End Region
-
 #Region "Eventi Controls"
     Public oCallParams As CLE__CLDP                                     'Parametri di chiamata
     Public oCleGest As CLEF4GEST                                        'Entity

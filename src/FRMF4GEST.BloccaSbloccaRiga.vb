@@ -93,7 +93,7 @@ Partial Public Class FRMF4GEST
                                 Me.pnErario.Controls.Item("edErate" & i.ToString).Focus()
                             End If
                         End If
-                    Case "I" 'Sezione inail
+                    Case "I" 'Sezione INPS
                         ' Unlike E, N and P, the I, R and L sections compare the tribute text
                         ' without trimming, so a code made only of spaces counts as filled in.
                         If Me.pnErario.Controls.Item("edItrib" & i.ToString).Text <> "" Then
@@ -127,13 +127,13 @@ Partial Public Class FRMF4GEST
                             Me.pnErario.Controls.Item("lbIprogr" & i.ToString).Text = "0"
                         End If
                         If bolLeggi = True Then
-                            'Valorizza le letture dei progressivi Inail
+                            'Valorizza le letture dei progressivi INPS
                             If NTSCInt(Me.pnErario.Controls.Item("lbIprogr" & i.ToString).Text) = 0 Then
                                 Me.pnErario.Controls.Item("lbIprogr" & i.ToString).Text = AssegnaProgressivo.ToString
                                 Me.pnErario.Controls.Item("edIsede" & i.ToString).Focus()
                             End If
                         End If
-                    Case "R" 'Sezione ici tributi locali  "R" - "L"
+                    Case "R" 'Sezione regioni
                         If Me.pnICI.Controls.Item("edRtrib" & i.ToString).Text <> "" Then
                             'valorizza il campo di controllo LEGGI SOLO
                             If strSez <> "*" And Me.pnICI.Controls.Item("edRreg" & i.ToString).BackColor <> Me.pnICI.Controls.Item("edRtrib" & i.ToString).BackColor Then

@@ -13,7 +13,7 @@ Imports SytaVan.CLE__CHIL
 Partial Public Class FRMF4GEST
     Inherits SytaVan.FRM__CHIL
 
-#Region "Filemaker"
+#Region "Stampa e file F24/CBI"
     ''' <summary>
     ''' Runs the whole print flow in a fixed order: check the bank codes, save, optionally write the
     ''' bank file, then build the PDF. It returns True only once GeneraPDF has returned. Validation
@@ -253,7 +253,7 @@ Partial Public Class FRMF4GEST
                 strLcred(nPos) = pnICI.Controls.Item("edLcred" & nPos.ToString).Text
             Next
 
-            '="=INPS="
+            '="=INAIL="
             ReDim strNsede(3)
             ReDim strNnumpos(3)
             ReDim strNcc(3)

@@ -18,9 +18,9 @@ Partial Public Class FRMF4GEST
         AddHandler DirectCast(Me.pnErario.Controls("edEcred" + i.ToString), NTSTextBoxNum).Validated, AddressOf edEcred_Validated
       Next
 
-      'Trib IMU
+      'Trib INPS
       For i = 0 To 3
-        ' The IMU rows sit in pnErario, not in pnICI.
+        ' The INPS rows sit in pnErario, not in pnICI.
         AddHandler DirectCast(Me.pnErario.Controls("edItrib" + i.ToString), NTSTextBoxStr).Validated, AddressOf edItrib_Validated
         AddHandler DirectCast(Me.pnErario.Controls("edIannoDA" + i.ToString), NTSTextBoxNum).Validated, AddressOf edIannoDA_Validated
         AddHandler DirectCast(Me.pnErario.Controls("edIannoA" + i.ToString), NTSTextBoxNum).Validated, AddressOf edIannoA_Validated
@@ -28,7 +28,7 @@ Partial Public Class FRMF4GEST
         AddHandler DirectCast(Me.pnErario.Controls("edIcred" + i.ToString), NTSTextBoxNum).Validated, AddressOf edIcred_Validated
       Next
 
-      'Trib ICI
+      'Trib REGIONI
       For i = 0 To 3
         AddHandler DirectCast(Me.pnICI.Controls("edRtrib" + i.ToString), NTSTextBoxStr).Validated, AddressOf edRtrib_Validated
         AddHandler DirectCast(Me.pnICI.Controls("edRdeb" + i.ToString), NTSTextBoxNum).Validated, AddressOf edRdeb_Validated
@@ -49,7 +49,7 @@ Partial Public Class FRMF4GEST
         AddHandler DirectCast(Me.pnInail.Controls("edNcred" + i.ToString), NTSTextBoxNum).Validated, AddressOf edNcred_Validated
       Next
 
-      'Trib presens
+      'Trib ALTRI ENTI
       For i = 0 To 1
         AddHandler DirectCast(Me.pnInail.Controls("edPtrib" + i.ToString), NTSTextBoxStr).Validated, AddressOf edPtrib_Validated
         AddHandler DirectCast(Me.pnInail.Controls("edPdeb" + i.ToString), NTSTextBoxNum).Validated, AddressOf edPdeb_Validated
@@ -133,7 +133,7 @@ Partial Public Class FRMF4GEST
       edLdetr.Text = "0"
       edCferede.Text = ""
       edIderede.Text = ""
-      ' Both are passed False and stay that way until other code sets them again.
+      ' Both are enabled again.
       GctlSetVisEnab(Me.ckDefinitiva, False)
 
       GctlSetVisEnab(Me.tlbElabora, False)

@@ -5,9 +5,6 @@ Imports SytaVan.CLN__STD
 Partial Public Class FRMF4GEST
     Inherits FRM__CHIL
 
-#Region " Controlli Automatici "
-#End Region
-
 #Region " Funzioni"
 
     ''' <summary>

@@ -2,7 +2,7 @@ Imports System.Math
 
 Partial Class FRMF4GEST
     Inherits FRM__CHIL
-    'Finestra di Gestione EPFA01
+    'Finestra di Gestione deleghe F24
 
 #Region " Codice generato dalla Progettazione schermo MASCHERA "
 

@@ -10,7 +10,7 @@ Imports SytaVan.COggetto
 Partial Public Class FRMF4GEST
     Inherits FRM__CHIL
 
-#Region " Form henerated code "
+#Region " Windows Form Designer generated code "
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.

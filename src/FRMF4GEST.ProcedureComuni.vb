@@ -14,10 +14,6 @@ Imports DevExpress.XtraEditors
 Partial Public Class FRMF4GEST
     Inherits FRM__CHIL
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
 #Region " Codice "
 
     Public Overridable Sub CalcolaTotali()
@@ -49,11 +45,11 @@ Partial Public Class FRMF4GEST
             dTmp2 = NTSCDec(Me.lbEsaldo.Text)
             dTmp = 0
             dTmp1 = 0
-            'IMPOSTA SOSTITUTIVA
+            'INPS
             dTmp = 0
             dTmp1 = 0
             For i = 0 To 3
-                ' The substitute tax rows also sit on pnErario, under the edIdeb and edIcred
+                ' The INPS rows also sit on pnErario, under the edIdeb and edIcred
                 ' names.
                 dTmp = ArrDbl(dTmp + NTSCDec(Me.pnErario.Controls.Item("edIdeb" & i.ToString).Text), oMenu.TrovaNdec(0))
                 dTmp1 = ArrDbl(dTmp1 + NTSCDec(Me.pnErario.Controls.Item("edIcred" & i.ToString).Text), oMenu.TrovaNdec(0))
@@ -62,7 +58,7 @@ Partial Public Class FRMF4GEST
             Me.lbItotcred.Text = dTmp1.ToString
             Me.lbIsaldo.Text = ArrDbl(dTmp - dTmp1, oMenu.TrovaNdec(0)).ToString
             dTmp2 = ArrDbl(dTmp2 + NTSCDec(Me.lbIsaldo.Text), oMenu.TrovaNdec(0))
-            'ICI
+            'REGIONI
             dTmp = 0
             dTmp1 = 0
             For i = 0 To 3
@@ -77,7 +73,7 @@ Partial Public Class FRMF4GEST
             dTmp = 0
             dTmp1 = 0
             For i = 0 To 3
-                ' The local tax rows share pnICI with the ICI rows, under different name prefixes.
+                ' The local tax rows share pnICI with the Regioni rows, under different name prefixes.
                 dTmp = ArrDbl(dTmp + NTSCDec(Me.pnICI.Controls.Item("edLdeb" & i.ToString).Text), oMenu.TrovaNdec(0))
                 dTmp1 = ArrDbl(dTmp1 + NTSCDec(Me.pnICI.Controls.Item("edLcred" & i.ToString).Text), oMenu.TrovaNdec(0))
             Next i
@@ -96,11 +92,11 @@ Partial Public Class FRMF4GEST
             Me.lbNtotcred.Text = dTmp1.ToString
             Me.lbNsaldo.Text = ArrDbl(dTmp - dTmp1, oMenu.TrovaNdec(0)).ToString
             dTmp2 = ArrDbl(dTmp2 + NTSCDec(Me.lbNsaldo.Text), oMenu.TrovaNdec(0))
-            'PROVINCIALI
+            'ALTRI ENTI
             dTmp = 0
             dTmp1 = 0
             For i = 0 To 1
-                ' The provincial rows share pnInail with the INAIL rows.
+                ' The other entities' rows share pnInail with the INAIL rows.
                 dTmp = ArrDbl(dTmp + NTSCDec(Me.pnInail.Controls.Item("edPdeb" & i.ToString).Text), oMenu.TrovaNdec(0))
                 dTmp1 = ArrDbl(dTmp1 + NTSCDec(Me.pnInail.Controls.Item("edPcred" & i.ToString).Text), oMenu.TrovaNdec(0))
             Next i

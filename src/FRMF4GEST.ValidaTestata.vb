@@ -15,14 +15,6 @@ Imports SytaVan.CLN__BNF0
 
 Partial Public Class FRMF4GEST
     Inherits FRM__CHIL
-#Region " Designer"
-
-#Region " Controlli e control-disposing handling"
-
-#End Region
-
-#End Region
-
   ''' <summary>
   ''' Checks the ABI code and, when it changes, resets the branch fields, which belong to the
   ''' previous bank. On failure the previous value is restored.

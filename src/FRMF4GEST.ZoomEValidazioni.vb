@@ -268,9 +268,9 @@ Partial Public Class FRMF4GEST
             ' suffix such as "edEdeb12" would give row 2.
             nNum = NTSCInt(strNome.Substring(strNome.Length - 1))
             If NTSCDec(pnErario.Controls("edEdeb" & nNum.ToString).Text) <> 0 Then
-                ' The two flags are shared by every row and every section of the form. A debit
-                ' clears its matching credit only once some credit field has been validated with a
-                ' non-zero amount, and the reverse holds for credits. Both start as False.
+                ' The two flags are shared by every row and every section of the form. Both start
+                ' as True, so a debit clears its matching credit; bAzzeraEdeb is False only while
+                ' this runs, so the credit's own handler does not clear the debit back.
                 bAzzeraEdeb = False
                 If bAzzeraEcred = True Then
                     ' The matching credit is looked up by name among the direct children of
