@@ -222,7 +222,7 @@ Public Class FRMF4DF24
             End Select
             strCCNonIntestato = oMenu.GetSettingBus("BSF4DF24", "RECENT", ".", "CCNonIntestato", "N", " ", "N")
             ' Only "S" checks the box; any other stored value leaves it unchecked.
-            ckCCNonIntestato.Checked = CBool(IIf(strCCNonIntestato = "S", True, False))
+            ckCCNonIntestato.Checked = (strCCNonIntestato = "S")
             ' The first time, with no saved folder, oApp.AscDir is proposed.
             strPathfile = oMenu.GetSettingBus("BSF4DF24", "RECENT", ".", "Pathfile", oApp.AscDir, " ", oApp.AscDir)
             edPathfile.Text = strPathfile
