@@ -10,10 +10,6 @@ Partial Public Class FRMF4GEST
     Dim nTmp As Integer = 0
     Dim strIdDeleted As String = ""
     Dim strNome As String = ""
-    ''' <summary>
-    ''' New String(6) {} gives an upper bound of 6, so the array holds seven empty slots, indexes 0
-    ''' through 6.
-    ''' </summary>
     Dim strEwhere() As String = New String(6) {}
     Dim strDescr As String = ""
     Dim strFile As String = "bsf42007"
@@ -28,10 +24,6 @@ Partial Public Class FRMF4GEST
 #End Region
 
 #Region "Property"
-    ''' <summary>
-    ''' These properties have no setters, so code outside the class can only read the module values;
-    ''' only the _P fields inside the class can change them.
-    ''' </summary>
     Public ReadOnly Property Moduli() As Integer
         Get
             Return Moduli_P
@@ -71,28 +63,18 @@ Partial Public Class FRMF4GEST
     Dim bAzzeraEcred As Boolean = True
 #End Region
 
-    ''' <summary>
-    ''' The debugger steps over members marked this way instead of stopping inside them.
-    ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Owned components are released only on an explicit Dispose, not during finalization. The
-        ' Nothing check skips this step when no component container exists.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
-        ' The base class is disposed on both paths, whether or not components existed.
         MyBase.Dispose(disposing)
     End Sub
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses bind to these controls. Assigning a new instance to a field
-    ''' moves its handlers to the new object and detaches them from the old one.
-    ''' </summary>
     Public WithEvents SolnonexBarManager1 As SytaVan.NTSBarManager
 
     Public WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl

@@ -223,8 +223,6 @@ Partial Public Class FRMF4GEST
 
             For nPos = 0 To 3
                 strLente(nPos) = pnICI.Controls.Item("edLente" & nPos.ToString).Text
-                ' The CType cast throws if a control with this name exists but is not an
-                ' NTSCheckBox.
                 If (CType(pnICI.Controls.Item("ckLrav" & nPos.ToString), NTSCheckBox)).Checked = True Then
                     bLrav(nPos) = True
                 Else

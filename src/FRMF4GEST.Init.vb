@@ -126,8 +126,6 @@ Partial Public Class FRMF4GEST
             oApp.MsgBoxErr(oApp.Tr(Me, 129191681809985150, "ERRORE in fase di creazione Entity:" & vbCrLf & "|" & sErrDyn & "|"))
             Return False
         Else
-            ' DirectCast throws if the created object is not a CLEF4GEST, instead of yielding
-            ' Nothing.
             oCleGest = DirectCast(oDyn, CLEF4GEST)
 
             ' This runs before oCleGest.Init because strRemoteServer and strRemotePort are passed
