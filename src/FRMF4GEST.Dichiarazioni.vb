@@ -57,7 +57,7 @@ Partial Public Class FRMF4GEST
 
 #End Region
 
-#Region "Option '"
+#Region "Option"
 
     Dim bAzzeraEdeb As Boolean = True
     Dim bAzzeraEcred As Boolean = True
