@@ -177,6 +177,15 @@ Public Module Apertura
         Return strNota
     End Function
 
+    ''' <summary>The path that the opener got: it runs apart from the program, so this waits for it.</summary>
+    Public Function PercorsoAperto(ByVal strNota As String) As String
+        For i As Integer = 1 To 100
+            If IO.File.Exists(strNota) AndAlso New IO.FileInfo(strNota).Length > 0 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return IO.File.ReadAllText(strNota)
+    End Function
+
     ''' <summary>The text of a PDF (pdftotext).</summary>
     Public Function TestoPdf(ByVal strFile As String) As String
         Dim psi As New ProcessStartInfo("pdftotext", "-layout """ & strFile & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}

@@ -57,7 +57,7 @@ Public Class StampaTest
             frm.tlbStampaVideo.PerformClick()
             Assert.Empty(App(frm).Errori)
             Assert.Equal(1, NTSCInt(Valore("SELECT count(*) FROM testf24")))
-            Dim strPdf As String = IO.File.ReadAllText(strNota)
+            Dim strPdf As String = PercorsoAperto(strNota)
             Assert.EndsWith("F24_2026_12_1_TEST.pdf", strPdf)
             Dim strTesto As String = TestoPdf(strPdf)
             Assert.Contains("modello 2013", strTesto)
